@@ -1,0 +1,94 @@
+Partial Public Class ConfigFood
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox134 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox135 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox136 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox137 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox138 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox144 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox145 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox146 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox147 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox148 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox149 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox150 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox151 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox152 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox153 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox154 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox155 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox156 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox157 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox158 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox159 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox161 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox162 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox163 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox164 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TextBox166 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox167 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox168 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox169 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox170 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox171 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox172 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox173 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox174 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox175 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox176 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox177 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox178 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox179 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox180 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    ''' <summary>
+    ''' Change flag for the back button: "Y" asks before leaving, "N" leaves at once. Any other
+    ''' value, including never having been set, leaves BackAddr_Click with nothing to do.
+    ''' </summary>
+    Dim entrd As String
+
+    Private Sub BackAddr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackAddr.Click
+        ' Zero is not a MsgBoxResult value, so when no prompt is shown only entrd = "N" can pass
+        ' the check below.
+        Dim result As Integer = 0
+        If entrd = "Y" Then
+            result = MsgBox("Are you sure you want to exit without saving your changes?", MsgBoxStyle.YesNo, "Go Back?")
+        End If
+        ' Answering No keeps the form open with the edits and the flag unchanged.
+        If result = MsgBoxResult.Yes Or entrd = "N" Then
+            Me.Hide()
+            Main.ConfigMenu.Visible = True
+            Config.Show()
+        End If
+    End Sub
+
+    Private Sub Ent_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ent.Click
+
+        ' The flag is cleared before saving. If savefood throws, the form stays open but a later
+        ' back click leaves without asking.
+        entrd = "N"
+        Call savefood()
+
+        ' This is the same hide-then-show sequence as the back button, so both exits leave the
+        ' configuration menu in the same state.
+        Me.Hide()
+        Main.ConfigMenu.Visible = True
+        Config.Show()
+    End Sub
+End Class

@@ -1,0 +1,92 @@
+Public Class Sync
+    Dim MyConnection As New SQLite.SQLiteConnection(MyConnString)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sync1.Click
+        Dim i As Integer
+        Dim syncConn As SQLite.SQLiteConnection
+        If SyncDb1.Text = "" Then 'no database declared
+            MsgBox("You must enter a path to the database you want to synchronize with.")
+        Else
+            If My.Computer.FileSystem.FileExists(SyncDb1.Text & "\DISCodb.s3db") = True Then
+                MyConnString2 = "Data Source=" + SyncDb1.Text + "\DISCodb.s3db"
+                syncConn = New SQLite.SQLiteConnection(MyConnString2)
+                syncConn.Open()
+                sqlQRY = "SELECT COUNT(*) FROM db WHERE 1;"
+                cmd = New SQLite.SQLiteCommand(sqlQRY, syncConn)
+                rows = cmd.ExecuteScalar
+                syncConn.Close()
+                MyConnection.Open()
+                sqlQRY = "SELECT COUNT(*) FROM db WHERE 1;"
+                cmd = New SQLite.SQLiteCommand(sqlQRY, MyConnection)
+                Dim rows2 As Integer = cmd.ExecuteScalar
+                MyConnection.Close()
+                Dim PBmax As Integer = rows
+                If rows2 > rows Then
+                    PBmax = rows2
+                End If
+                PB1.Maximum = PBmax
+                Dim response As Integer = MsgBox("Your local database has " & rows2 & " records" & vbCrLf & "The Sync database has " & rows & " records" & vbCrLf & "Do you want to proceed to merge?", MsgBoxStyle.YesNo)
+                If response = 6 Then 'copy any records currently present in database to a newly created synchronized database
+                    syncConn.Open()
+                    sqlQRY = "SELECT * FROM db WHERE 1;"
+                    cmd = New SQLite.SQLiteCommand(sqlQRY, syncConn)
+                    rdr = cmd.ExecuteReader
+                    MyConnection.Open()
+
+                    While rdr.Read()
+                        sqlQRY = "SELECT id FROM db WHERE date=@date AND time=@time AND client=@client AND stn=@stn;"
+                        cmd2 = New SQLite.SQLiteCommand(sqlQRY, MyConnection)
+                        cmd2.Parameters.AddWithValue("@date", "" & rdr.GetValue(1))
+                        cmd2.Parameters.AddWithValue("@time", "" & rdr.GetValue(2))
+                        cmd2.Parameters.AddWithValue("@client", "" & rdr.GetValue(3))
+                        cmd2.Parameters.AddWithValue("@stn", "" & rdr.GetValue(5))
+                        Dim id As Integer = cmd2.ExecuteScalar
+                        If id = 0 Then 'record does not exist in local database
+                            Dim cPath As String = rdr.GetValue(7)
+                            cPath = cPath.Replace("'", "")
+                            rows = sqry("INSERT INTO db VALUES (NULL,'" & rdr.GetValue(1) & "','" & rdr.GetValue(2) & "','" & rdr.GetValue(3) & "','" & rdr.GetValue(4) & "','" & rdr.GetValue(5) & "','" & rdr.GetValue(6) & "','" & cPath & "','" & rdr.GetValue(8) & "','" & rdr.GetValue(9) & "','" & rdr.GetValue(10) & "','" & rdr.GetValue(11) & "','" & rdr.GetValue(12) & "','" & rdr.GetValue(13) & "','" & rdr.GetValue(14) & "','" & rdr.GetValue(15) & "','" & rdr.GetValue(16) & "','" & rdr.GetValue(17) & "','" & rdr.GetValue(18) & "','" & rdr.GetValue(19) & "','" & rdr.GetValue(20) & "','" & rdr.GetValue(21) & "','" & rdr.GetValue(22) & "','" & rdr.GetValue(23) & "','" & rdr.GetValue(24) & "','" & rdr.GetValue(25) & "','" & rdr.GetValue(26) & "','" & rdr.GetValue(27) & "','" & rdr.GetValue(28) & "','" & rdr.GetValue(29) & "','" & rdr.GetValue(30) & "','" & rdr.GetValue(31) & "','" & rdr.GetValue(32) & "','" & rdr.GetValue(33) & "','" & rdr.GetValue(34) & "','" & rdr.GetValue(35) & "','" & rdr.GetValue(36) & "','" & rdr.GetValue(37) & "','" & rdr.GetValue(38) & "','" & rdr.GetValue(39) & "','" & rdr.GetValue(40) & "','" & rdr.GetValue(41) & "');")
+                            i += 1
+                        End If
+                        PB1.Increment(1)
+                        PB1.Refresh()
+                        Me.Refresh()
+                    End While
+                    MyConnection.Close()
+                    syncConn.Close()
+                    MsgBox("Part 1 complete.  A total of " & i & " records were added to your database")
+                    i = 0
+                    PB1.Value = 0
+                    MyConnection.Open()
+                    sqlQRY = "SELECT * FROM db WHERE 1;"
+                    cmd = New SQLite.SQLiteCommand(sqlQRY, MyConnection)
+                    rdr = cmd.ExecuteReader
+                    syncConn.Open()
+
+                    While rdr.Read()
+                        sqlQRY = "SELECT id FROM db WHERE date=@date AND time=@time AND client=@client AND stn=@stn;"
+                        cmd2 = New SQLite.SQLiteCommand(sqlQRY, syncConn)
+                        cmd2.Parameters.AddWithValue("@date", "" & rdr.GetValue(1))
+                        cmd2.Parameters.AddWithValue("@time", "" & rdr.GetValue(2))
+                        cmd2.Parameters.AddWithValue("@client", "" & rdr.GetValue(3))
+                        cmd2.Parameters.AddWithValue("@stn", "" & rdr.GetValue(5))
+                        Dim id As Integer = cmd2.ExecuteScalar
+                        If id = 0 Then 'record does not exist in other database
+                            Dim cPath As String = rdr.GetValue(7)
+                            cPath = cPath.Replace("'", "")
+                            rows = sqry2("INSERT INTO db VALUES (NULL,'" & rdr.GetValue(1) & "','" & rdr.GetValue(2) & "','" & rdr.GetValue(3) & "','" & rdr.GetValue(4) & "','" & rdr.GetValue(5) & "','" & rdr.GetValue(6) & "','" & cPath & "','" & rdr.GetValue(8) & "','" & rdr.GetValue(9) & "','" & rdr.GetValue(10) & "','" & rdr.GetValue(11) & "','" & rdr.GetValue(12) & "','" & rdr.GetValue(13) & "','" & rdr.GetValue(14) & "','" & rdr.GetValue(15) & "','" & rdr.GetValue(16) & "','" & rdr.GetValue(17) & "','" & rdr.GetValue(18) & "','" & rdr.GetValue(19) & "','" & rdr.GetValue(20) & "','" & rdr.GetValue(21) & "','" & rdr.GetValue(22) & "','" & rdr.GetValue(23) & "','" & rdr.GetValue(24) & "','" & rdr.GetValue(25) & "','" & rdr.GetValue(26) & "','" & rdr.GetValue(27) & "','" & rdr.GetValue(28) & "','" & rdr.GetValue(29) & "','" & rdr.GetValue(30) & "','" & rdr.GetValue(31) & "','" & rdr.GetValue(32) & "','" & rdr.GetValue(33) & "','" & rdr.GetValue(34) & "','" & rdr.GetValue(35) & "','" & rdr.GetValue(36) & "','" & rdr.GetValue(37) & "','" & rdr.GetValue(38) & "','" & rdr.GetValue(39) & "','" & rdr.GetValue(40) & "','" & rdr.GetValue(41) & "');")
+                            i += 1
+                        End If
+                        PB1.Increment(1)
+                        PB1.Refresh()
+                        Me.Refresh()
+                    End While
+                    syncConn.Close()
+                    MyConnection.Close()
+                    MsgBox("Merge complete.  A total of " & i & " records were added to the other database")
+                End If
+            Else
+                MsgBox("Sorry, there is no DISCo Database at that location")
+            End If
+
+        End If
+    End Sub
+End Class
