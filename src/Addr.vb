@@ -1,0 +1,5 @@
+Public Class Addr
+
+    Public Sub Language()
+    End Sub
+End Class

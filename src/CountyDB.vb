@@ -1,0 +1,5 @@
+Public Class CountyDB
+
+    Public Sub cdbld()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Public Class DistSites
+
+    Public Sub loaddistsites()
+    End Sub
+End Class

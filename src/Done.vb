@@ -1,0 +1,2 @@
+Public Class Done
+End Class

@@ -1,0 +1,5 @@
+Public Class Education
+
+    Public Sub Language()
+    End Sub
+End Class

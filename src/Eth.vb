@@ -1,0 +1,5 @@
+Public Class Eth
+
+    Public Sub Language()
+    End Sub
+End Class

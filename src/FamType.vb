@@ -1,0 +1,5 @@
+Public Class FamType
+
+    Public Sub Language()
+    End Sub
+End Class

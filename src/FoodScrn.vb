@@ -1,0 +1,5 @@
+Public Class FoodScrn
+
+    Public Sub fsload()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Public Class Hisp
+
+    Public Sub Language()
+    End Sub
+End Class

@@ -1,0 +1,63 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Housing
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.HsgBox = New System.Windows.Forms.TextBox()
+        Me.WICBox = New System.Windows.Forms.TextBox()
+        Me.Under5box = New System.Windows.Forms.TextBox()
+        Me.SuspendLayout()
+        '
+        'HsgBox
+        '
+        Me.HsgBox.Location = New System.Drawing.Point(20, 20)
+        Me.HsgBox.Name = "HsgBox"
+        '
+        'WICBox
+        '
+        Me.WICBox.Location = New System.Drawing.Point(20, 60)
+        Me.WICBox.Name = "WICBox"
+        '
+        'Under5box
+        '
+        Me.Under5box.Location = New System.Drawing.Point(20, 100)
+        Me.Under5box.Name = "Under5box"
+        '
+        'Housing
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.MintCream
+        Me.ClientSize = New System.Drawing.Size(1008, 542)
+        Me.Controls.Add(Me.HsgBox)
+        Me.Controls.Add(Me.WICBox)
+        Me.Controls.Add(Me.Under5box)
+        Me.Name = "Housing"
+        Me.Text = "Housing"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents HsgBox As System.Windows.Forms.TextBox
+    Friend WithEvents WICBox As System.Windows.Forms.TextBox
+    Friend WithEvents Under5box As System.Windows.Forms.TextBox
+End Class

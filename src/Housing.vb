@@ -1,0 +1,5 @@
+Public Class Housing
+
+    Public Sub Language()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Public Class Inc
+
+    Public Sub Language()
+    End Sub
+End Class

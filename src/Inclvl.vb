@@ -1,0 +1,5 @@
+Public Class Inclvl
+
+    Public Sub Language()
+    End Sub
+End Class

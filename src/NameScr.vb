@@ -1,0 +1,5 @@
+Public Class NameScr
+
+    Public Sub Language()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Public Class Notes
+
+    Public Sub notesload()
+    End Sub
+End Class

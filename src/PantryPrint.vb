@@ -1,0 +1,2 @@
+Public Class PantryPrint
+End Class

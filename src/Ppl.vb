@@ -1,0 +1,5 @@
+Public Class Ppl
+
+    Public Sub Language()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Public Class Profile
+
+    Public Sub Prload()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Public Class Reports
+
+    Public Sub reportsld()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Public Class ReportsSH
+
+    Public Sub reportsld()
+    End Sub
+End Class

@@ -1,0 +1,2 @@
+Public Class SS
+End Class

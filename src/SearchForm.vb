@@ -1,0 +1,2 @@
+Public Class SearchForm
+End Class

@@ -1,0 +1,8 @@
+Public Class Services
+
+    Public Sub loadserv()
+    End Sub
+
+    Public Sub saveserv()
+    End Sub
+End Class

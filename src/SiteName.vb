@@ -1,0 +1,2 @@
+Public Class SiteName
+End Class
