@@ -156,6 +156,7 @@ Public Class Config
                     MyConnection.Close()
                     ConfigLoad()
                 Catch q As Exception
+                    MyConnection.Close()
                     MsgBox(q.Message)
                 End Try
                 If active = "D" Then
@@ -365,7 +366,7 @@ Public Class Config
     Private Sub ColDate_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles ColDate.DateChanged
         coldt = ColDate.SelectionStart
     End Sub
-    Private Sub ImpAddr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ImpAddr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim curLine As String
         Dim impfi As String = "dbtable.sql"
         Dim ctr As Integer = 0

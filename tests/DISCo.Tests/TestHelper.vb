@@ -21,14 +21,20 @@ Friend Module TestHelper
         End Get
     End Property
 
-    ''' <summary>New forms, cleared shared state and a new data folder holding a fresh database.</summary>
-    Public Function Fresh(Optional ByVal withDb As Boolean = True) As String
+    ''' <summary>New instances of all the program's forms.</summary>
+    Public Sub Fresh_Forms()
         For Each p As PropertyInfo In Forms.GetType().GetProperties()
             Dim f As FieldInfo = Forms.GetType().GetField("m_" & p.Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
             If f IsNot Nothing AndAlso f.GetValue(Forms) IsNot Nothing Then p.SetValue(Forms, Nothing)
         Next
+    End Sub
+
+    ''' <summary>New forms, cleared shared state and a new data folder holding a fresh database.</summary>
+    Public Function Fresh(Optional ByVal withDb As Boolean = True) As String
+        Fresh_Forms()
+        Dim keep() As String = {"ver", "queslist", "incsrce", "incsrcesp", "eths", "ethsp", "famtye", "famtyesp", "educe", "educesp", "hsge", "hsgesp"}
         For Each f As FieldInfo In GetType(DISCo.Module1).GetFields(BindingFlags.Public Or BindingFlags.Static)
-            If f.Name = "ver" Or f.Name = "queslist" Or f.Name.EndsWith("e") Or f.Name.EndsWith("sp") And f.Name <> "hispsp" And f.Name <> "ethnsp" Then Continue For
+            If keep.Contains(f.Name) Then Continue For
             If f.FieldType.IsArray Then
                 Array.Clear(f.GetValue(Nothing), 0, f.GetValue(Nothing).Length)
             ElseIf f.FieldType.IsValueType Then
@@ -40,10 +46,10 @@ Friend Module TestHelper
         DISCo.Module1.lang = "Eng"
         Answers.Clear()
         Said.Clear()
-        If answerer Is Nothing Then
-            answerer = New Timer With {.Interval = 30}
-            answerer.Start()
-        End If
+        ' A timer ticks on the thread that starts it, and each test may run on its own thread.
+        If answerer IsNot Nothing Then answerer.Dispose()
+        answerer = New Timer With {.Interval = 30}
+        answerer.Start()
         Dim home As String = Path.Combine(Path.GetTempPath(), "disco-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(home, "DISCo"))
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", home)
@@ -69,6 +75,28 @@ Friend Module TestHelper
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Adds a street to addr (if none) and a collection site with the given question flags for
+    ''' steps 1..18 (default all "Y"), pantry types and distribution sites, reloads Config and
+    ''' chooses the site as a user does.
+    ''' </summary>
+    Public Sub AddSite(ByVal name As String, Optional ByVal flags As String = "Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y", Optional ByVal pantry As String = "N", Optional ByVal sites As String = "N")
+        If CInt(Db("SELECT count(*) FROM addr")) = 0 Then Db("INSERT INTO addr (street,city,zip,census) VALUES ('MAIN ST','SPRINGFIELD','12345','101.01')")
+        Dim f(50) As String
+        Dim fl() As String = Split(flags, ",")
+        For i As Integer = 0 To 17
+            f(i + 4) = fl(i)
+        Next
+        f(35) = If(pantry = "N", "N", "Y") : f(37) = pantry : f(38) = "Y" : f(40) = sites
+        Db("INSERT INTO configs VALUES (NULL,'','" & name & "','','')")
+        Dim newid As Integer = CInt(Db("SELECT max(id) FROM configs"))
+        f(0) = name : f(1) = CStr(newid) : f(2) = name & " Title" : f(3) = name & " Titulo"
+        Db("UPDATE configs SET data='" & Join(f, "|") & "' WHERE id=" & newid)
+        Forms.Config.ConfigLoad()
+        Forms.Config.Site1.SelectedItem = name
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Runs a statement on the program's database and gives the first value.</summary>
     Public Function Db(ByVal sql As String) As Object
         Dim conn As New SQLiteConnection(DISCo.Module1.MyConnString)
@@ -78,9 +106,9 @@ Friend Module TestHelper
         Return v
     End Function
 
-    ''' <summary>Clicks a control the way a user does, even on a hidden form.</summary>
-    Public Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    ''' <summary>Clicks a control or menu item the way a user does, even on a hidden form.</summary>
+    Public Sub Click(ByVal c As Object)
+        c.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
 
