@@ -1,3 +1,5 @@
+Imports System.Data.SQLite
+
 Partial Public Class ConfigFood
     Inherits System.Windows.Forms.Form
 
@@ -161,13 +163,89 @@ Partial Public Class ConfigFood
         End If
     End Sub
 
+    ''' <summary>
+    ''' The grid box of pantry item r (1..15) for household size s (1..10, 11, 12 = 12 and more).
+    ''' </summary>
+    Private Function qbox(ByVal r As Integer, ByVal s As Integer) As TextBox
+        Dim n As Integer = 10 * (r - 1) + s
+        If s = 11 Then n = 150 + r
+        If s = 12 Then n = 165 + r
+        Return Me.Controls("TextBox" & n)
+    End Function
+
     Public Sub CFload()
+        Main.ConfigMenu.Visible = False
+        loadfood()
+        ' Filling the item names fires their TextChanged handlers, so the flag is cleared after.
+        entrd = "N"
     End Sub
 
     Public Sub loadfood()
+        Dim MyConnection As New SQLiteConnection(MyConnString)
+        Dim r, s As Integer
+        Dim sp() As String
+        For r = 1 To 15
+            Me.Controls("In" & r).Text = ""
+            For s = 1 To 12
+                qbox(r, s).Text = ""
+            Next
+        Next
+        'Row 1 holds the 15 item names, rows 2 to 16 the quantities of items 1 to 15 by household size
+        MyConnection.Open()
+        sqlQRY = "SELECT id,item FROM pantry WHERE id BETWEEN 1 AND 16;"
+        cmd = New SQLiteCommand(sqlQRY, MyConnection)
+        rdr = cmd.ExecuteReader()
+        While rdr.Read()
+            sp = Split(rdr.GetValue(1).ToString, "^")
+            If rdr.GetValue(0) = 1 Then
+                For r = 1 To 15
+                    If r <= sp.Length Then Me.Controls("In" & r).Text = sp(r - 1)
+                Next
+            Else
+                For s = 1 To 12
+                    If s <= sp.Length Then qbox(rdr.GetValue(0) - 1, s).Text = sp(s - 1)
+                Next
+            End If
+        End While
+        MyConnection.Close()
     End Sub
 
     Public Sub savefood()
+        Dim MyConnection As New SQLiteConnection(MyConnString)
+        Dim r, s As Integer
+        Dim t() As String
+        MyConnection.Open()
+        For r = 0 To 15
+            If r = 0 Then
+                ReDim t(14)
+                For s = 1 To 15
+                    t(s - 1) = Me.Controls("In" & s).Text
+                Next
+            Else
+                ReDim t(11)
+                For s = 1 To 12
+                    t(s - 1) = qbox(r, s).Text
+                Next
+            End If
+            ' The type column keeps its value.
+            sqlQRY = "INSERT OR REPLACE INTO pantry (id,item,type) VALUES (@id,@item,(SELECT type FROM pantry WHERE id=@id));"
+            cmd = New SQLiteCommand(sqlQRY, MyConnection)
+            cmd.Parameters.AddWithValue("@id", r + 1)
+            cmd.Parameters.AddWithValue("@item", Join(t, "^"))
+            cmd.ExecuteNonQuery()
+        Next
+        MyConnection.Close()
+    End Sub
+
+    Private Sub In_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles In1.TextChanged, In2.TextChanged, In3.TextChanged, In4.TextChanged, In5.TextChanged, In6.TextChanged, In7.TextChanged, In8.TextChanged, In9.TextChanged, In10.TextChanged, In11.TextChanged, In12.TextChanged, In13.TextChanged, In14.TextChanged, In15.TextChanged
+        entrd = "Y"
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'Advanced Setup
+        Me.Hide()
+        AdvancedFood.MdiParent = Main
+        AdvancedFood.Show()
     End Sub
 
     Private Sub Ent_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ent.Click

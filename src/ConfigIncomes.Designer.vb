@@ -22,6 +22,7 @@ Partial Class ConfigIncomes
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
         Me.In1 = New System.Windows.Forms.TextBox()
         Me.In2 = New System.Windows.Forms.TextBox()
         Me.In3 = New System.Windows.Forms.TextBox()
@@ -29,49 +30,89 @@ Partial Class ConfigIncomes
         Me.In5 = New System.Windows.Forms.TextBox()
         Me.In6 = New System.Windows.Forms.TextBox()
         Me.In7 = New System.Windows.Forms.TextBox()
+        Me.SaveBtn = New System.Windows.Forms.Button()
+        Me.BackAddr = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(40, 20)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(800, 50)
+        Me.Label1.Text = "Texts of the income level buttons (e.g. $0-$500 a month)."
         '
         'In1
         '
-        Me.In1.Location = New System.Drawing.Point(20, 20)
+        Me.In1.Location = New System.Drawing.Point(40, 70)
         Me.In1.Name = "In1"
+        Me.In1.Size = New System.Drawing.Size(300, 26)
+        Me.In1.TabIndex = 0
         '
         'In2
         '
-        Me.In2.Location = New System.Drawing.Point(20, 60)
+        Me.In2.Location = New System.Drawing.Point(40, 110)
         Me.In2.Name = "In2"
+        Me.In2.Size = New System.Drawing.Size(300, 26)
+        Me.In2.TabIndex = 1
         '
         'In3
         '
-        Me.In3.Location = New System.Drawing.Point(20, 100)
+        Me.In3.Location = New System.Drawing.Point(40, 150)
         Me.In3.Name = "In3"
+        Me.In3.Size = New System.Drawing.Size(300, 26)
+        Me.In3.TabIndex = 2
         '
         'In4
         '
-        Me.In4.Location = New System.Drawing.Point(20, 140)
+        Me.In4.Location = New System.Drawing.Point(40, 190)
         Me.In4.Name = "In4"
+        Me.In4.Size = New System.Drawing.Size(300, 26)
+        Me.In4.TabIndex = 3
         '
         'In5
         '
-        Me.In5.Location = New System.Drawing.Point(20, 180)
+        Me.In5.Location = New System.Drawing.Point(40, 230)
         Me.In5.Name = "In5"
+        Me.In5.Size = New System.Drawing.Size(300, 26)
+        Me.In5.TabIndex = 4
         '
         'In6
         '
-        Me.In6.Location = New System.Drawing.Point(20, 220)
+        Me.In6.Location = New System.Drawing.Point(40, 270)
         Me.In6.Name = "In6"
+        Me.In6.Size = New System.Drawing.Size(300, 26)
+        Me.In6.TabIndex = 5
         '
         'In7
         '
-        Me.In7.Location = New System.Drawing.Point(20, 260)
+        Me.In7.Location = New System.Drawing.Point(40, 310)
         Me.In7.Name = "In7"
+        Me.In7.Size = New System.Drawing.Size(300, 26)
+        Me.In7.TabIndex = 6
+        '
+        'SaveBtn
+        '
+        Me.SaveBtn.Location = New System.Drawing.Point(40, 370)
+        Me.SaveBtn.Name = "SaveBtn"
+        Me.SaveBtn.Size = New System.Drawing.Size(140, 36)
+        Me.SaveBtn.TabIndex = 7
+        Me.SaveBtn.Text = "Save"
+        '
+        'BackAddr
+        '
+        Me.BackAddr.Location = New System.Drawing.Point(200, 370)
+        Me.BackAddr.Name = "BackAddr"
+        Me.BackAddr.Size = New System.Drawing.Size(140, 36)
+        Me.BackAddr.TabIndex = 8
+        Me.BackAddr.Text = "Back"
         '
         'ConfigIncomes
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 18.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.MintCream
         Me.ClientSize = New System.Drawing.Size(1008, 542)
+        Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.In1)
         Me.Controls.Add(Me.In2)
         Me.Controls.Add(Me.In3)
@@ -79,12 +120,16 @@ Partial Class ConfigIncomes
         Me.Controls.Add(Me.In5)
         Me.Controls.Add(Me.In6)
         Me.Controls.Add(Me.In7)
+        Me.Controls.Add(Me.SaveBtn)
+        Me.Controls.Add(Me.BackAddr)
+        Me.Font = New System.Drawing.Font("Arial", 12.0!)
         Me.Name = "ConfigIncomes"
-        Me.Text = "ConfigIncomes"
+        Me.Text = "Income Buttons"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents In1 As System.Windows.Forms.TextBox
     Friend WithEvents In2 As System.Windows.Forms.TextBox
     Friend WithEvents In3 As System.Windows.Forms.TextBox
@@ -92,4 +137,6 @@ Partial Class ConfigIncomes
     Friend WithEvents In5 As System.Windows.Forms.TextBox
     Friend WithEvents In6 As System.Windows.Forms.TextBox
     Friend WithEvents In7 As System.Windows.Forms.TextBox
+    Friend WithEvents SaveBtn As System.Windows.Forms.Button
+    Friend WithEvents BackAddr As System.Windows.Forms.Button
 End Class

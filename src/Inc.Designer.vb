@@ -22,13 +22,135 @@ Partial Class Inc
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.BackAddr = New System.Windows.Forms.Button()
+        Me.AddrSub = New System.Windows.Forms.Button()
+        Me.Q1 = New System.Windows.Forms.Label()
+        Me.I1 = New System.Windows.Forms.Button()
+        Me.I2 = New System.Windows.Forms.Button()
+        Me.I3 = New System.Windows.Forms.Button()
+        Me.I4 = New System.Windows.Forms.Button()
+        Me.I5 = New System.Windows.Forms.Button()
+        Me.I6 = New System.Windows.Forms.Button()
+        Me.I7 = New System.Windows.Forms.Button()
+        Me.I8 = New System.Windows.Forms.Button()
+        Me.I9 = New System.Windows.Forms.Button()
+        Me.I10 = New System.Windows.Forms.Button()
         Me.IncBox = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
+        'BackAddr
+        '
+        Me.BackAddr.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.BackAddr.Location = New System.Drawing.Point(16, 11)
+        Me.BackAddr.Name = "BackAddr"
+        Me.BackAddr.Size = New System.Drawing.Size(132, 36)
+        Me.BackAddr.TabIndex = 0
+        Me.BackAddr.Text = "Back"
+        '
+        'AddrSub
+        '
+        Me.AddrSub.Font = New System.Drawing.Font("Arial", 27.75!, System.Drawing.FontStyle.Bold)
+        Me.AddrSub.Location = New System.Drawing.Point(654, 470)
+        Me.AddrSub.Name = "AddrSub"
+        Me.AddrSub.Size = New System.Drawing.Size(340, 60)
+        Me.AddrSub.TabIndex = 1
+        Me.AddrSub.Text = "Next"
+        '
+        'Q1
+        '
+        Me.Q1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold)
+        Me.Q1.Location = New System.Drawing.Point(16, 60)
+        Me.Q1.Name = "Q1"
+        Me.Q1.Size = New System.Drawing.Size(980, 40)
+        '
+        'I1
+        '
+        Me.I1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I1.Location = New System.Drawing.Point(16, 110)
+        Me.I1.Name = "I1"
+        Me.I1.Size = New System.Drawing.Size(190, 80)
+        Me.I1.TabIndex = 3
+        '
+        'I2
+        '
+        Me.I2.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I2.Location = New System.Drawing.Point(214, 110)
+        Me.I2.Name = "I2"
+        Me.I2.Size = New System.Drawing.Size(190, 80)
+        Me.I2.TabIndex = 4
+        '
+        'I3
+        '
+        Me.I3.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I3.Location = New System.Drawing.Point(412, 110)
+        Me.I3.Name = "I3"
+        Me.I3.Size = New System.Drawing.Size(190, 80)
+        Me.I3.TabIndex = 5
+        '
+        'I4
+        '
+        Me.I4.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I4.Location = New System.Drawing.Point(610, 110)
+        Me.I4.Name = "I4"
+        Me.I4.Size = New System.Drawing.Size(190, 80)
+        Me.I4.TabIndex = 6
+        '
+        'I5
+        '
+        Me.I5.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I5.Location = New System.Drawing.Point(808, 110)
+        Me.I5.Name = "I5"
+        Me.I5.Size = New System.Drawing.Size(190, 80)
+        Me.I5.TabIndex = 7
+        '
+        'I6
+        '
+        Me.I6.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I6.Location = New System.Drawing.Point(16, 200)
+        Me.I6.Name = "I6"
+        Me.I6.Size = New System.Drawing.Size(190, 80)
+        Me.I6.TabIndex = 8
+        '
+        'I7
+        '
+        Me.I7.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I7.Location = New System.Drawing.Point(214, 200)
+        Me.I7.Name = "I7"
+        Me.I7.Size = New System.Drawing.Size(190, 80)
+        Me.I7.TabIndex = 9
+        '
+        'I8
+        '
+        Me.I8.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I8.Location = New System.Drawing.Point(412, 200)
+        Me.I8.Name = "I8"
+        Me.I8.Size = New System.Drawing.Size(190, 80)
+        Me.I8.TabIndex = 10
+        '
+        'I9
+        '
+        Me.I9.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I9.Location = New System.Drawing.Point(610, 200)
+        Me.I9.Name = "I9"
+        Me.I9.Size = New System.Drawing.Size(190, 80)
+        Me.I9.TabIndex = 11
+        '
+        'I10
+        '
+        Me.I10.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold)
+        Me.I10.Location = New System.Drawing.Point(808, 200)
+        Me.I10.Name = "I10"
+        Me.I10.Size = New System.Drawing.Size(190, 80)
+        Me.I10.TabIndex = 12
+        '
         'IncBox
         '
-        Me.IncBox.Location = New System.Drawing.Point(20, 20)
+        Me.IncBox.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold)
+        Me.IncBox.Location = New System.Drawing.Point(16, 300)
         Me.IncBox.Name = "IncBox"
+        Me.IncBox.Size = New System.Drawing.Size(640, 40)
+        Me.IncBox.TabIndex = 13
+        Me.IncBox.ReadOnly = True
         '
         'Inc
         '
@@ -36,12 +158,39 @@ Partial Class Inc
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.MintCream
         Me.ClientSize = New System.Drawing.Size(1008, 542)
+        Me.Controls.Add(Me.BackAddr)
+        Me.Controls.Add(Me.AddrSub)
+        Me.Controls.Add(Me.Q1)
+        Me.Controls.Add(Me.I1)
+        Me.Controls.Add(Me.I2)
+        Me.Controls.Add(Me.I3)
+        Me.Controls.Add(Me.I4)
+        Me.Controls.Add(Me.I5)
+        Me.Controls.Add(Me.I6)
+        Me.Controls.Add(Me.I7)
+        Me.Controls.Add(Me.I8)
+        Me.Controls.Add(Me.I9)
+        Me.Controls.Add(Me.I10)
         Me.Controls.Add(Me.IncBox)
         Me.Name = "Inc"
-        Me.Text = "Inc"
+        Me.Text = "Income Type"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
+    Friend WithEvents BackAddr As System.Windows.Forms.Button
+    Friend WithEvents AddrSub As System.Windows.Forms.Button
+    Friend WithEvents Q1 As System.Windows.Forms.Label
+    Friend WithEvents I1 As System.Windows.Forms.Button
+    Friend WithEvents I2 As System.Windows.Forms.Button
+    Friend WithEvents I3 As System.Windows.Forms.Button
+    Friend WithEvents I4 As System.Windows.Forms.Button
+    Friend WithEvents I5 As System.Windows.Forms.Button
+    Friend WithEvents I6 As System.Windows.Forms.Button
+    Friend WithEvents I7 As System.Windows.Forms.Button
+    Friend WithEvents I8 As System.Windows.Forms.Button
+    Friend WithEvents I9 As System.Windows.Forms.Button
+    Friend WithEvents I10 As System.Windows.Forms.Button
     Friend WithEvents IncBox As System.Windows.Forms.TextBox
 End Class

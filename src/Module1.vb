@@ -242,6 +242,8 @@ Public Module Module1
                         pv = Split("" & r.GetValue(1), "|")
                     End If
                     conn.Close()
+                    ' The service lists are filled anew, so no choice is left from the last client.
+                    Services.loadserv()
                     numsvcs = 1
                     For i = 1 To 9
                         .Controls("PV" & i).Text = If(i <= pv.Length, pv(i - 1), "")

@@ -22,7 +22,69 @@ Partial Class Reports
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.BackAddr = New System.Windows.Forms.Button
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.FromDate = New System.Windows.Forms.DateTimePicker
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.ToDate = New System.Windows.Forms.DateTimePicker
+        Me.RunBtn = New System.Windows.Forms.Button
+        Me.RepBox = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
+        '
+        'BackAddr
+        '
+        Me.BackAddr.Location = New System.Drawing.Point(12, 12)
+        Me.BackAddr.Name = "BackAddr"
+        Me.BackAddr.Size = New System.Drawing.Size(100, 30)
+        Me.BackAddr.TabIndex = 0
+        Me.BackAddr.Text = "Back"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(130, 20)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "From:"
+        '
+        'FromDate
+        '
+        Me.FromDate.Location = New System.Drawing.Point(175, 16)
+        Me.FromDate.Name = "FromDate"
+        Me.FromDate.Size = New System.Drawing.Size(200, 20)
+        Me.FromDate.TabIndex = 1
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(390, 20)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "To:"
+        '
+        'ToDate
+        '
+        Me.ToDate.Location = New System.Drawing.Point(420, 16)
+        Me.ToDate.Name = "ToDate"
+        Me.ToDate.Size = New System.Drawing.Size(200, 20)
+        Me.ToDate.TabIndex = 2
+        '
+        'RunBtn
+        '
+        Me.RunBtn.Location = New System.Drawing.Point(640, 12)
+        Me.RunBtn.Name = "RunBtn"
+        Me.RunBtn.Size = New System.Drawing.Size(120, 30)
+        Me.RunBtn.TabIndex = 3
+        Me.RunBtn.Text = "Run Report"
+        '
+        'RepBox
+        '
+        Me.RepBox.Anchor = CType(15, System.Windows.Forms.AnchorStyles)
+        Me.RepBox.Location = New System.Drawing.Point(12, 56)
+        Me.RepBox.Multiline = True
+        Me.RepBox.Name = "RepBox"
+        Me.RepBox.ReadOnly = True
+        Me.RepBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.RepBox.Size = New System.Drawing.Size(984, 474)
+        Me.RepBox.TabIndex = 4
         '
         'Reports
         '
@@ -30,10 +92,25 @@ Partial Class Reports
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.MintCream
         Me.ClientSize = New System.Drawing.Size(1008, 542)
+        Me.Controls.Add(Me.RepBox)
+        Me.Controls.Add(Me.RunBtn)
+        Me.Controls.Add(Me.ToDate)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.FromDate)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.BackAddr)
         Me.Name = "Reports"
         Me.Text = "Reports"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
+    Friend WithEvents BackAddr As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents FromDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ToDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RunBtn As System.Windows.Forms.Button
+    Friend WithEvents RepBox As System.Windows.Forms.TextBox
 End Class

@@ -16,6 +16,7 @@ Public Class ServicesPrint
         ev.HasMorePages = False
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        skip = Nothing
         chk()
     End Sub
     Sub chk()

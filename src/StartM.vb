@@ -154,6 +154,7 @@ Public Class StartM
         inclvlvar = 0
         housingtype = Nothing
         fhh = Nothing
+        wic = Nothing
         Hisp.Ans2.Text = Nothing
         Ppl.LB1.Items.Clear()
         Ppl.AgeBox.Text = Nothing

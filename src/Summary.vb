@@ -358,7 +358,7 @@ Public Class Summary
     End Sub
     Private Sub Hsg2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hsg2.Click
         Me.Hide()
-        curq = 15
+        curq = 14
         findnext()
     End Sub
     Private Sub CreateNotes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateNotes.Click
