@@ -3,14 +3,13 @@ Imports System.Data.SQLite
 Public Class DistSites
 
     ''' <summary>
-    ''' Lists the distribution sites of table distsites2 as "id) name-hnum-street", here and in
-    ''' Done's ChooseBox, where the client's site is picked.
+    ''' Lists the distribution sites of table distsites2 as "id) name-hnum-street", as Done's
+    ''' ChooseBox shows them.
     ''' </summary>
     Public Sub loaddistsites()
         Dim line As String
         Main.ConfigMenu.Visible = False
         SiteList.Items.Clear()
-        Done.ChooseBox.Items.Clear()
         Dim MyConnection As New SQLiteConnection(MyConnString)
         MyConnection.Open()
         sqlQRY = "SELECT id,name,hnum,street FROM distsites2 ORDER BY id;"
@@ -19,7 +18,6 @@ Public Class DistSites
         While rdr.Read
             line = rdr.GetValue(0) & ") " & Convert.ToString(rdr.GetValue(1)) & "-" & Convert.ToString(rdr.GetValue(2)) & "-" & Convert.ToString(rdr.GetValue(3))
             SiteList.Items.Add(line)
-            Done.ChooseBox.Items.Add(line)
         End While
         MyConnection.Close()
     End Sub

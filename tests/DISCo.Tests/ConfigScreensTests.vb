@@ -173,7 +173,6 @@ Public Class ConfigScreensTests
             .StreetBox.Text = "OAK AVE"
             Click(.AddBtn)
             Assert.Equal({"1) Church-12-MAIN ST", "2) School-5-OAK AVE"}, Items(.SiteList))
-            Assert.Equal({"1) Church-12-MAIN ST", "2) School-5-OAK AVE"}, Items(Forms.Done.ChooseBox))
             .SiteList.SelectedIndex = 0
             Click(.RemoveBtn)
             Click(.BackAddr)
