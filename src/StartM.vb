@@ -139,6 +139,8 @@ Public Class StartM
             ethnsp(i) = Nothing
         Next
         housenum = ""
+        zipc = ""
+        census = ""
         cityname = ""
         streetname = ""
         aptnm = ""

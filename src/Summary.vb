@@ -118,8 +118,8 @@ Public Class Summary
             If Len(hrs(0)) = 1 Then hrs(0) = "0" & hrs(0)
             tm = CStr(hrs(0)) & ":" & hrs(1) & ":" & hrs(2)
             ' Builds per-person lists with a trailing "^". For example, ages 34 and 8 give
-            ' "34^8^". When hhldq is 0, all four lists stay empty.
-            For i = 0 To hhldq - 1
+            ' "34^8^". When hhldq is 0, the client's own answers still make one entry.
+            For i = 0 To Math.Max(hhldq, 1) - 1
                 agel = agel & age(i) & "^"
                 sexl = sexl & sex(i) & "^"
                 hispl = hispl & hispsp(i) & "^"
