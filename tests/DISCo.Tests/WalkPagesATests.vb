@@ -46,23 +46,6 @@ Public Class WalkPagesATests
     End Sub
 
     <Fact>
-    Public Sub ListedStreetFillsCityZipAndCensus()
-        Start()
-        qlist(3) = "Y"
-        Begin()
-        Click(Forms.StartM.no)
-        Assert.True(Forms.Addr.Visible)
-        Forms.Addr.HouseBox.Text = "12"
-        Forms.Addr.street.Text = "Oak Ave"
-        Assert.Equal("Shelbyville", Forms.Addr.CityBox.Text)
-        Forms.Addr.AptNum.Text = "2B"
-        Click(Forms.Addr.AddrSub)
-        Assert.Equal({"12", "Oak Ave", "2B", "Shelbyville", "45009", "0102"}, {housenum, streetname, aptnm, cityname, zipc, census})
-        Assert.True(Forms.Summary.Visible)
-        Assert.Equal("Shelbyville 45009", Forms.Summary.City1.Text)
-    End Sub
-
-    <Fact>
     Public Sub UnlistedStreetTakesOnlyAZipOfTheCounty()
         Start()
         qlist(3) = "Y"

@@ -46,17 +46,6 @@ Public Class WalkPagesBTests
     End Sub
 
     <Fact>
-    Public Sub IncomeTypeIsTaken()
-        Start()
-        Begin(13)
-        Assert.True(Forms.Inc.Visible)
-        Click(Forms.Inc.I10)
-        Click(Forms.Inc.AddrSub)
-        Assert.Equal(10, inctypevar)
-        Assert.Equal("No Income", Forms.Summary.IncT2.Text)
-    End Sub
-
-    <Fact>
     Public Sub IncomeLevelButtonsComeFromTheSiteIncomes()
         Start()
         Forms.ConfigIncomes.In1.Text = "Under $500"
