@@ -122,6 +122,17 @@ Public Module Module1
                 Ppl.Language()
                 Ppl.Show()
             Case 7 To 9
+                ' "Y" asks yes or no, "YY" the number of members; a step not collected is hidden.
+                YNpg.HIPanel.Visible = qlist(7) = "Y"
+                YNpg.HIPanel2.Visible = qlist(7) = "YY"
+                YNpg.HIbox.Visible = asked(7)
+                YNpg.DisPanel.Visible = qlist(8) = "Y"
+                YNpg.DisPanel2.Visible = qlist(8) = "YY"
+                YNpg.DisBox.Visible = asked(8)
+                YNpg.FSPanel.Visible = asked(9)
+                If healthins > 0 Then YNpg.HIbox.Text = ynt(healthins)
+                If disabled > 0 Then YNpg.DisBox.Text = ynt(disabled)
+                If foodstamps > 0 Then YNpg.FSBox.Text = ynt(foodstamps)
                 YNpg.Language()
                 YNpg.Show()
             Case 10

@@ -2,8 +2,8 @@ Imports System.Data.SQLite
 
 ''' <summary>
 ''' Second Harvest Report: for the chosen month, the households served (clients with a visit),
-''' the individuals (household sizes of the month's visits) by age group, and the homeless
-''' households, under the agency profile.
+''' the individuals (household size of each household's latest visit of the month) by age group,
+''' and the homeless households, under the agency profile.
 ''' </summary>
 Public Class ReportsSH
     Dim MyConnection As New SQLiteConnection(MyConnString)
@@ -30,7 +30,9 @@ Public Class ReportsSH
             lines.Add("")
         End If
         lines.Add("Second Harvest Report for " & Format(MonthPick.Value, "MMMM yyyy"))
-        sqlQRY = "SELECT COUNT(DISTINCT client),IFNULL(SUM(CAST(hhsize AS INTEGER)),0),COUNT(DISTINCT CASE WHEN homeless='1' THEN client END) FROM db WHERE date>=@d1 AND date<=@d2;"
+        ' Each household's latest visit of the month: SQLite takes the bare id from the row of MAX(date).
+        Dim latest As String = "id IN (SELECT id FROM (SELECT id,MAX(date) FROM db WHERE date>=@d1 AND date<=@d2 GROUP BY client))"
+        sqlQRY = "SELECT COUNT(DISTINCT client),IFNULL(SUM(CASE WHEN " & latest & " THEN CAST(hhsize AS INTEGER) END),0),COUNT(DISTINCT CASE WHEN homeless='1' THEN client END) FROM db WHERE date>=@d1 AND date<=@d2;"
         cmd = New SQLiteCommand(sqlQRY, MyConnection)
         cmd.Parameters.AddWithValue("@d1", mo * 100 + 1)
         cmd.Parameters.AddWithValue("@d2", mo * 100 + 31)
@@ -41,7 +43,7 @@ Public Class ReportsSH
         Dim homel As String = "Homeless Households: " & rdr.GetValue(2)
         ' The age column holds each member's age button text joined by "^"; its first number
         ' is the lowest age of the group.
-        sqlQRY = "SELECT age FROM db WHERE date>=@d1 AND date<=@d2;"
+        sqlQRY = "SELECT age FROM db WHERE " & latest & ";"
         cmd = New SQLiteCommand(sqlQRY, MyConnection)
         cmd.Parameters.AddWithValue("@d1", mo * 100 + 1)
         cmd.Parameters.AddWithValue("@d2", mo * 100 + 31)

@@ -14,7 +14,7 @@ Public Class IntakeWalkTests
 
     <Fact>
     Public Sub NewClientIsWalkedThroughEveryPageToTheDatabase()
-        StartSite("Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y")
+        StartSite("Y,Y,Y,Y,Y,Y,Y,YY,Y,Y,Y,Y,Y,Y,Y,Y,Y,Y")
         Click(Forms.StartM.Lbutton)
         Assert.Equal("Sí", Forms.StartM.yes.Text)
         Click(Forms.StartM.Lbutton)
@@ -35,7 +35,11 @@ Public Class IntakeWalkTests
             Click(.AgeBtn2) : Click(.Male) : Click(.AddPer)
             Click(.AddrSub)
         End With
-        Click(Forms.YNpg.HIYes) : Click(Forms.YNpg.DisNo) : Click(Forms.YNpg.FSYes) : Click(Forms.YNpg.AddrSub)
+        With Forms.YNpg
+            ' Health insurance as yes or no, disability as the number of members.
+            Assert.False(.HIPanel2.Visible Or .DisPanel.Visible)
+            Press(.HIYes) : Press(.ButtonUp) : Press(.ButtonUp) : Press(.FSYes) : Press(.AddrSub)
+        End With
         Click(Forms.Hisp.HYes) : Click(Forms.Hisp.AddrSub)
         Click(Forms.Eth.E2) : Click(Forms.Eth.AddrSub)
         Click(Forms.Education.E3) : Click(Forms.Education.AddrSub)
@@ -50,7 +54,7 @@ Public Class IntakeWalkTests
         Assert.Equal("2", Db("SELECT clientnum FROM clientnum WHERE id=1"))
         Click(Forms.Summary.Submit1)
         Dim row As String = CStr(Db("SELECT client||'/'||homeless||'/'||name||'/'||housenum||'/'||addr||'/'||apt||'/'||city||'/'||zip||'/'||censustract||'/'||hhsize||'/'||age||'/'||sex||'/'||healthins||'/'||disabled||'/'||foodstamps||'/'||hisp||'/'||ethnicity||'/'||education||'/'||famty||'/'||incsrc||'/'||income||'/'||housing||'/'||wic||'/'||esgsubpop||'/'||fhh||'/'||date FROM db"))
-        Assert.Equal("1/2/Ann Lee/12/MAIN ST/3/SPRINGFIELD/12345/101.01/2/18-59^2-17^/2^1^/1/2/1/1^^/2^^/3/2/1/Under $1000/2/1/Veteran/1/" & curdy, row)
+        Assert.Equal("1/2/Ann Lee/12/MAIN ST/3/SPRINGFIELD/12345/101.01/2/18-59^2-17^/2^1^/1/4/1/1^^/2^^/3/2/1/Under $1000/2/1/Veteran/1/" & curdy, row)
         Assert.Equal(1, curq)
         Assert.True(Forms.StartM.Visible)
         Assert.Equal("1", Forms.StartM.ifm1.Text)
@@ -83,9 +87,9 @@ Public Class IntakeWalkTests
 
     <Fact>
     Public Sub ReturningClientNumberLoadsTheLastVisit()
-        StartSite("N,Y,Y,N,N,N,N,N,N,N,N,N,N,N,N,N,N,N")
+        StartSite("N,Y,Y,N,N,N,N,N,Y,N,N,N,N,N,N,N,N,N")
         Db("INSERT INTO db (date,time,client,name,housenum,addr,hhsize,age,sex,hisp,ethnicity) VALUES (20240101,'09:00:00','55','Old Name','1','ELM ST','1','18-59^','1^','2^','1^')")
-        Db("INSERT INTO db (date,time,client,name,housenum,addr,hhsize,age,sex,hisp,ethnicity) VALUES (20240201,'09:00:00','55','Carla Diaz','9','OAK ST','1','18-59^','2^','2^','1^')")
+        Db("INSERT INTO db (date,time,client,name,housenum,addr,hhsize,age,sex,hisp,ethnicity,foodstamps) VALUES (20240201,'09:00:00','55','Carla Diaz','9','OAK ST','1','18-59^','2^','2^','1^','1')")
         Forms.StartM.ifmin.Text = "999"
         Click(Forms.StartM.IFMY)
         Assert.Contains("That Client # is not in the database", Said)
@@ -97,5 +101,9 @@ Public Class IntakeWalkTests
         Assert.Equal("Carla Diaz", Forms.Summary.Name2.Text)
         Assert.Equal("9", Forms.Summary.House1.Text)
         Assert.Equal("1", Db("SELECT clientnum FROM clientnum WHERE id=1"))
+        ' Its answers stay shown on the page a Summary field opens.
+        Click(Forms.Summary.FS2)
+        Assert.True(Forms.YNpg.FSPanel.Visible And Not Forms.YNpg.HIbox.Visible)
+        Assert.Equal("Yes", Forms.YNpg.FSBox.Text)
     End Sub
 End Class

@@ -45,18 +45,19 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
-    Public Sub SecondHarvestReportGivesTheMonthsHouseholdsAndAgeGroups()
+    Public Sub SecondHarvestReportCountsEachHouseholdOnceFromItsLatestVisit()
         Start()
         Db("INSERT INTO profile (id,name,addr,city,state,zip) VALUES (1,'Hope Pantry','1 Main St','Springfield','PA','15001')")
-        Visit(20240305, "1", 3, "18-59^0-17^60+^", 1, "", "", "")
-        Visit(20240320, "2", 2, "18-59^0-17^", 2, "", "", "")
-        Visit(20240402, "3", 4, "18-59^18-59^0-17^0-17^", 1, "", "", "")
+        Visit(20241103, "501", 3, "34^8^1^", 2, "", "", "")
+        Visit(20241110, "502", 1, "70^", 1, "", "", "")
+        Visit(20241117, "501", 3, "34^8^1^", 2, "", "", "")
+        Visit(20241202, "503", 4, "18-59^18-59^0-17^0-17^", 1, "", "", "")
         Click(Forms.Main.SecondHarvestReportToolStripMenuItem)
-        Forms.ReportsSH.MonthPick.Value = #3/15/2024#
+        Forms.ReportsSH.MonthPick.Value = #11/15/2024#
         Click(Forms.ReportsSH.RunBtn)
         Dim s As String = Shown(Forms.ReportsSH.RepBox)
         Assert.StartsWith("Hope Pantry|1 Main St|Springfield, PA 15001|", s)
-        Assert.Contains("|Households: 2|Individuals: 5|   Children (under 18): 2|   Adults (18-59): 2|   Seniors (60 and over): 1|Homeless Households: 1", s)
+        Assert.Contains("|Households: 2|Individuals: 4|   Children (under 18): 2|   Adults (18-59): 1|   Seniors (60 and over): 1|Homeless Households: 1", s)
     End Sub
 
     <Fact>

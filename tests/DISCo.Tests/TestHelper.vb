@@ -112,6 +112,12 @@ Friend Module TestHelper
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Clicks a control only a user can reach: shown, with its form and panels, and enabled.</summary>
+    Public Sub Press(ByVal c As Control)
+        Assert.True(c.Visible And c.Enabled, c.Name & " is not on screen")
+        Click(c)
+    End Sub
+
     Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" And f.Visible Then
