@@ -28,8 +28,7 @@ Public Class ChoiceList
         'Delete item from choicelist array and database record 
         Dim del As Integer = 0
 
-        ' CLload appends to both lists, so they are cleared first or every item would appear
-        ' twice.
+        ' Both lists are emptied and CLload lists every row again.
         CLBox.Items.Clear()
 
         entrd = "Y"
@@ -78,16 +77,22 @@ Public Class ChoiceList
     Private Sub ChoiceList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'Handle User attempt to Close Control (supress windows quit)
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", vbYesNo, "Exit?")
-        ' cf keeps the first answer, so later closes don't ask again. 7 is vbNo.
-        If cf = 7 Then e.Cancel = True
-
-        Application.Exit()
+        ' cf keeps the answer for the other forms closing at the same time. 7 is vbNo; it is
+        ' cleared once this close is over, so the next close asks again.
+        If cf = 7 Then
+            e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            Application.Exit()
+        End If
     End Sub
     Sub CLload()
         'Load Choice_list record selection fields (Y/N)
         Dim i As Integer = 0
 
         DISCo.Main.ConfigMenu.Visible = False
+        CLBox.Items.Clear()
+        DeleteBox.Items.Clear()
         MyConnection.Open()
 
         sqlQRY = ("SELECT id,item,sel FROM choice WHERE 1;")
@@ -109,6 +114,7 @@ Public Class ChoiceList
                 ' starts empty.
                 i = i + 1
             Loop
+            rdr.Close()
 
         End If
         MyConnection.Close()
@@ -123,6 +129,7 @@ Public Class ChoiceList
             rdr.Read()
             AddCatBox.Items.Clear()
             Dim sp() As String = Split(rdr.GetValue(1), "^")
+            rdr.Close()
             ' The pantry item must split into at least 15 parts on "^". Empty parts are skipped.
             For i = 0 To 14
                 If sp(i) <> Nothing Then AddCatBox.Items.Add(sp(i))

@@ -3,7 +3,9 @@ Public Class Clothing
     Dim skip As String
     Dim fd As String
     Private Sub printtext(ByVal sender As System.Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
-        ev.Graphics.DrawString(a, New Font("Arial", 16, FontStyle.Regular), Brushes.Black, 10, 10)
+        Using f As New Font("Arial", 16, FontStyle.Regular)
+            ev.Graphics.DrawString(a, f, Brushes.Black, 10, 10)
+        End Using
         ev.HasMorePages = False
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -34,6 +36,7 @@ Public Class Clothing
         If skip <> "Yes" Then
             PrintDocument1.Print()
         End If
+        PrintDocument1.Dispose()
         ' A dup of "Yes" suppresses one save and is then cleared, so the next client saves.
         If dup <> "Yes" Then
             saveentry()
@@ -55,7 +58,9 @@ Public Class Clothing
         End If
         If cf = vbNo Then
             e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            Application.Exit()
         End If
-        Application.Exit()
     End Sub
 End Class

@@ -29,13 +29,14 @@ Public Class ClothingChoice
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         Dim i As Integer = 0 'counter variable
-        ' CLload re-adds every row, so both lists are emptied first to avoid duplicates.
+        ' Both lists are emptied and CLload lists every row again; the delete list only after its
+        ' text is read.
         CLBox.Items.Clear()
-        DeleteBox.Items.Clear()
         entrd = "Y"
 
         Dim nitm As String = "DELETE FROM clothingchoice WHERE item='" & Replace(DeleteBox.Text, "'", "''") & "';"
         rows = sqry(nitm)
+        DeleteBox.Items.Clear()
 
         CLload()
 
@@ -74,16 +75,20 @@ Public Class ClothingChoice
 
     Private Sub ChoiceList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
-        ' 7 is the No answer.
+        ' 7 is the No answer. It is cleared once this close is over, so the next close asks again.
         If cf = 7 Then
             e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            Application.Exit()
         End If
-        Application.Exit()
     End Sub
 
     Public Sub CLload()
         Dim i As Integer = 0
         Main.ConfigMenu.Visible = False
+        CLBox.Items.Clear()
+        DeleteBox.Items.Clear()
         MyConnection.Open()
         sqlQRY = "SELECT id,item,sel FROM clothingchoice WHERE 1;"
         cmd = New SQLiteCommand(sqlQRY, MyConnection)

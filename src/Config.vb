@@ -42,13 +42,16 @@ Public Class Config
     End Sub
 
     Private Sub Config_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        ' An empty cf means ask. A reply of 7 is No, which cancels the close. EX clears cf so the
-        ' question is always asked from the button.
+        ' An empty cf means ask. A reply of 7 is No, which cancels the close; it is cleared once
+        ' this close is over, so the next close asks again. EX clears cf so the question is always
+        ' asked from the button.
         If cf = "" Then cf = (MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?"))
         If cf = 7 Then
             e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            Application.Exit()
         End If
-        Application.Exit()
     End Sub
 
     Private Sub EX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EX.Click
@@ -202,7 +205,6 @@ Public Class Config
             MyConnection.Open()
             sqlQRY = "SELECT serial FROM serials WHERE 1"
             cmd = New SQLiteCommand(sqlQRY, MyConnection)
-            rdr = cmd.ExecuteReader
             serial = 99999 'One non existent
             Dim sadd As Integer = 0
             Dim myint As Integer = 0
@@ -210,10 +212,13 @@ Public Class Config
                 Randomize()
                 ' Draws fall in 0 to 89326.
                 serial = Int(Rnd() * 89327)
+                ' Each draw is checked against every row.
+                rdr = cmd.ExecuteReader
                 While rdr.Read
                     myint = rdr.GetInt32(0)
                     If myint = serial Then Exit While
                 End While
+                rdr.Close()
                 If Not myint = serial Then Exit Do
                 sadd = sadd + 1
                 ' After 30 draws the last value is kept even if it is taken, and no serials row is
@@ -241,7 +246,9 @@ Public Class Config
         ' A null currsite means no site is chosen yet, so 0 is used.
         If DBNull.Value.Equals(rdr.GetValue(0)) Then
             currsite = 0
-            rows = sqry("INSERT INTO serials VALUES (NULL," & serial & ",0);")
+            cmd = New SQLiteCommand("UPDATE serials SET currsite=0 WHERE serial=@serial;", MyConnection)
+            cmd.Parameters.AddWithValue("@serial", serial)
+            rows = cmd.ExecuteNonQuery()
         Else
             currsite = rdr.GetValue(0)
         End If

@@ -225,6 +225,7 @@ Public Class Main
         rdr = cmd.ExecuteReader
         rdr.Read()
         ver = Val(rdr.GetValue(0))
+        rdr.Close()
         MyConn.Close()
         nodb = "N"
 

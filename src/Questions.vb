@@ -5,11 +5,11 @@ Public Class Questions
     Dim entd As String = ""
     Dim MyConnection As SQLiteConnection = New SQLiteConnection(MyConnString)
 
-    Private Sub List1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub List1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List1.Click
         entd = "Y"
     End Sub
 
-    Private Sub List2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub List2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List2.Click
         entd = "Y"
     End Sub
 
@@ -86,14 +86,14 @@ Public Class Questions
             sqlQRY = "UPDATE clientnum SET clientnum=@clientnum;"
             cmd = New SQLiteCommand(sqlQRY, MyConnection)
             cmd.Parameters.AddWithValue("@clientnum", CStr(Val(Cnum.Text)))
-            rows = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
         End If
 
         If rows = 0 Then
             sqlQRY = "INSERT INTO configs VALUES (NULL,@data,@name,'','');"
             cmd = New SQLiteCommand(sqlQRY, MyConnection)
             cmd.Parameters.AddWithValue("@data", cfline)
-            cmd.Parameters.AddWithValue("@name", currtitle)
+            cmd.Parameters.AddWithValue("@name", Config.Site1.Text)
             rows = cmd.ExecuteNonQuery()
         Else
             sqlQRY = "UPDATE configs SET data=@data WHERE id=@id;"
@@ -143,6 +143,7 @@ Public Class Questions
             rdr.Read()
 
             myitems = Split(rdr.GetString(1), "|")
+            rdr.Close()
 
             If myitems.Count > 40 Then
                 For x = 1 To 19
@@ -165,9 +166,9 @@ Public Class Questions
 
                 Next
 
-                If Mid(myitems(10), 2, 1) = "Y" Then CB10.Checked = True
-                If Mid(myitems(11), 2, 1) = "Y" Then CB11.Checked = True
-                If Mid(myitems(13), 2, 1) = "Y" Then CB13.Checked = True
+                CB10.Checked = (Mid(myitems(10), 2, 1) = "Y")
+                CB11.Checked = (Mid(myitems(11), 2, 1) = "Y")
+                CB13.Checked = (Mid(myitems(13), 2, 1) = "Y")
             End If
 
             ' These unchecks fire the option handlers, which reset pantry, so pantry is read from

@@ -10,7 +10,9 @@ Public Class ServicesPrint
 
     Private Sub printtext(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
         'this will notfy printdocument to print the text
-        ev.Graphics.DrawString(a, New Font("Arial", 16, FontStyle.Regular), Brushes.Black, 10, 10)
+        Using f As New Font("Arial", 16, FontStyle.Regular)
+            ev.Graphics.DrawString(a, f, Brushes.Black, 10, 10)
+        End Using
         ' Everything prints on one page without wrapping, so nine services plus the header must
         ' fit.
         ev.HasMorePages = False
@@ -48,6 +50,7 @@ Public Class ServicesPrint
         If skip <> "Yes" Then
             printDocument1.Print()
         End If
+        printDocument1.Dispose()
         ' When dup is "Yes" the save is skipped for this client only, and dup is cleared for the
         ' next one.
         If dup <> "Yes" Then
@@ -68,12 +71,14 @@ Public Class ServicesPrint
     Private Sub ServicesPrint_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         'close msgbox and kill program
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
-        'if msgbox id no, closing canceled
+        'if msgbox id no, closing canceled; cf is cleared once this close is over, so the next asks
         If cf = vbNo Then
             e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            'closes program if confirmed yes
+            Application.Exit()
         End If
-        'closes program if confirmed yes
-        Application.Exit()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

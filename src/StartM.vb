@@ -36,12 +36,17 @@ Public Class StartM
     'Asks for confirmation before exiting
     Private Sub sfb_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The question is only asked when cf is empty. EX_Click clears cf first, so Exit always
-        ' asks. Any other close reuses an answer already stored in cf.
+        ' asks. The other forms closing at the same time reuse the answer stored in cf.
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
-        ' 7 is the No result of MsgBox.
-        If cf = 7 Then e.Cancel = True
-        'Ends the application
-        Application.Exit()
+        ' 7 is the No result of MsgBox. It is cleared once this close is over, so the next close
+        ' asks again.
+        If cf = 7 Then
+            e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            'Ends the application
+            Application.Exit()
+        End If
     End Sub
 
     'Switch the language between Spanish and English

@@ -64,10 +64,15 @@ Public Class Summary
         End If
     End Sub
     Private Sub Summary_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' cf is asked only when empty. MsgBox returns 7 for No, which cancels the close.
+        ' cf is asked only when empty. MsgBox returns 7 for No, which cancels the close; it is
+        ' cleared once this close is over, so the next close asks again.
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
-        If cf = 7 Then e.Cancel = True
-        Application.Exit()
+        If cf = 7 Then
+            e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            Application.Exit()
+        End If
     End Sub
     Private Sub BackAddr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackAddr.Click
         Me.Hide()
@@ -108,8 +113,9 @@ Public Class Summary
         End If
         If user = Nothing Then
             lastifm = ifmnum
-            ' The time string is expected to have an AM/PM part after a space, as in "1:05:09 PM".
-            tmp = Split(TimeValue(Now), " ")
+            ' The time string may have an AM/PM part after a space, as in "1:05:09 PM". A 24-hour
+            ' time such as "13:05:09" has none, so the added space gives an empty one.
+            tmp = Split(TimeValue(Now) & " ", " ")
             hrs = Split(tmp(0), ":")
             ' Converts 12-hour parts to a zero-padded 24-hour time. "1:05:09 PM" becomes
             ' "13:05:09", "12:30:00 AM" becomes "00:30:00", and "9:15:00 AM" becomes "09:15:00".
@@ -187,6 +193,7 @@ Public Class Summary
             rdr.Read()
             las = rdr.GetValue(0)
             items = rdr.GetValue(1)
+            rdr.Close()
         End If
         MyConnection.Close()
         MyConnection.Open()
@@ -198,6 +205,7 @@ Public Class Summary
             rdr.Read()
             lasc = rdr.GetValue(0)
             items = rdr.GetValue(1)
+            rdr.Close()
         End If
         MyConnection.Close()
 
@@ -211,6 +219,7 @@ Public Class Summary
             lass = rdr.GetValue(0)
             items = rdr.GetValue(1)
             n = rdr.GetValue(2)
+            rdr.Close()
         End If
         MyConnection.Close()
 
@@ -235,6 +244,7 @@ Public Class Summary
                 rdr = cmd.ExecuteReader
                 rdr.Read()
                 last = rdr.GetValue(0)
+                rdr.Close()
             End If
             MyConnection.Close()
         End If

@@ -43,13 +43,18 @@ Public Class Sync
                         If id = 0 Then 'record does not exist in local database
                             Dim cPath As String = rdr.GetValue(7)
                             cPath = cPath.Replace("'", "")
-                            rows = sqry("INSERT INTO db VALUES (NULL,'" & rdr.GetValue(1) & "','" & rdr.GetValue(2) & "','" & rdr.GetValue(3) & "','" & rdr.GetValue(4) & "','" & rdr.GetValue(5) & "','" & rdr.GetValue(6) & "','" & cPath & "','" & rdr.GetValue(8) & "','" & rdr.GetValue(9) & "','" & rdr.GetValue(10) & "','" & rdr.GetValue(11) & "','" & rdr.GetValue(12) & "','" & rdr.GetValue(13) & "','" & rdr.GetValue(14) & "','" & rdr.GetValue(15) & "','" & rdr.GetValue(16) & "','" & rdr.GetValue(17) & "','" & rdr.GetValue(18) & "','" & rdr.GetValue(19) & "','" & rdr.GetValue(20) & "','" & rdr.GetValue(21) & "','" & rdr.GetValue(22) & "','" & rdr.GetValue(23) & "','" & rdr.GetValue(24) & "','" & rdr.GetValue(25) & "','" & rdr.GetValue(26) & "','" & rdr.GetValue(27) & "','" & rdr.GetValue(28) & "','" & rdr.GetValue(29) & "','" & rdr.GetValue(30) & "','" & rdr.GetValue(31) & "','" & rdr.GetValue(32) & "','" & rdr.GetValue(33) & "','" & rdr.GetValue(34) & "','" & rdr.GetValue(35) & "','" & rdr.GetValue(36) & "','" & rdr.GetValue(37) & "','" & rdr.GetValue(38) & "','" & rdr.GetValue(39) & "','" & rdr.GetValue(40) & "','" & rdr.GetValue(41) & "');")
+                            cmd2 = New SQLite.SQLiteCommand("INSERT INTO db VALUES (NULL,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28,@p29,@p30,@p31,@p32,@p33,@p34,@p35,@p36,@p37,@p38,@p39,@p40,@p41);", MyConnection)
+                            For j As Integer = 1 To 41
+                                cmd2.Parameters.AddWithValue("@p" & j, If(j = 7, cPath, "" & rdr.GetValue(j)))
+                            Next
+                            rows = cmd2.ExecuteNonQuery
                             i += 1
                         End If
                         PB1.Increment(1)
                         PB1.Refresh()
                         Me.Refresh()
                     End While
+                    rdr.Close()
                     MyConnection.Close()
                     syncConn.Close()
                     MsgBox("Part 1 complete.  A total of " & i & " records were added to your database")
@@ -72,13 +77,18 @@ Public Class Sync
                         If id = 0 Then 'record does not exist in other database
                             Dim cPath As String = rdr.GetValue(7)
                             cPath = cPath.Replace("'", "")
-                            rows = sqry2("INSERT INTO db VALUES (NULL,'" & rdr.GetValue(1) & "','" & rdr.GetValue(2) & "','" & rdr.GetValue(3) & "','" & rdr.GetValue(4) & "','" & rdr.GetValue(5) & "','" & rdr.GetValue(6) & "','" & cPath & "','" & rdr.GetValue(8) & "','" & rdr.GetValue(9) & "','" & rdr.GetValue(10) & "','" & rdr.GetValue(11) & "','" & rdr.GetValue(12) & "','" & rdr.GetValue(13) & "','" & rdr.GetValue(14) & "','" & rdr.GetValue(15) & "','" & rdr.GetValue(16) & "','" & rdr.GetValue(17) & "','" & rdr.GetValue(18) & "','" & rdr.GetValue(19) & "','" & rdr.GetValue(20) & "','" & rdr.GetValue(21) & "','" & rdr.GetValue(22) & "','" & rdr.GetValue(23) & "','" & rdr.GetValue(24) & "','" & rdr.GetValue(25) & "','" & rdr.GetValue(26) & "','" & rdr.GetValue(27) & "','" & rdr.GetValue(28) & "','" & rdr.GetValue(29) & "','" & rdr.GetValue(30) & "','" & rdr.GetValue(31) & "','" & rdr.GetValue(32) & "','" & rdr.GetValue(33) & "','" & rdr.GetValue(34) & "','" & rdr.GetValue(35) & "','" & rdr.GetValue(36) & "','" & rdr.GetValue(37) & "','" & rdr.GetValue(38) & "','" & rdr.GetValue(39) & "','" & rdr.GetValue(40) & "','" & rdr.GetValue(41) & "');")
+                            cmd2 = New SQLite.SQLiteCommand("INSERT INTO db VALUES (NULL,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28,@p29,@p30,@p31,@p32,@p33,@p34,@p35,@p36,@p37,@p38,@p39,@p40,@p41);", syncConn)
+                            For j As Integer = 1 To 41
+                                cmd2.Parameters.AddWithValue("@p" & j, If(j = 7, cPath, "" & rdr.GetValue(j)))
+                            Next
+                            rows = cmd2.ExecuteNonQuery
                             i += 1
                         End If
                         PB1.Increment(1)
                         PB1.Refresh()
                         Me.Refresh()
                     End While
+                    rdr.Close()
                     syncConn.Close()
                     MyConnection.Close()
                     MsgBox("Merge complete.  A total of " & i & " records were added to the other database")

@@ -54,14 +54,17 @@ Public Class YNpg
     End Sub
 
     Private Sub YNpg_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' cf keeps the first answer, so the exit question is asked only while cf is empty.
+        ' cf keeps the first answer for the other forms closing at the same time, so the exit
+        ' question is asked only while cf is empty. A No is cleared once this close is over.
         If cf = "" Then
             cf = MsgBox("Are you sure you want to exit?", vbYesNo, "Exit?")
         End If
         If cf = vbNo Then
             e.Cancel = True
+            BeginInvoke(New MethodInvoker(Sub() cf = ""))
+        Else
+            Application.Exit()
         End If
-        Application.Exit()
     End Sub
 
     Public Sub Language()

@@ -43,13 +43,28 @@ Public Class ConfigTests
         Click(Forms.Config.EX)
         Assert.Contains("Are you sure you want to exit?", Said)
         Assert.True(Forms.Config.Visible)
+        ' The window's own close asks again after a No.
+        Answers.Enqueue(DialogResult.No)
+        Forms.Config.Close()
+        Assert.Equal(2, Said.FindAll(Function(s) s = "Are you sure you want to exit?").Count)
+        Assert.True(Forms.Config.Visible)
     End Sub
 
     <Fact>
     Public Sub QuestionsAreSavedAndReadBack()
         Start()
+        ' A site name typed on Config is saved as a new site.
+        Forms.Config.Site1.Text = "East"
+        Click(Forms.Main.QuestionsToolStripMenuItem)
+        Forms.Questions.List1.SetItemChecked(1, True)
+        Click(Forms.Questions.SaveBtn)
+        Assert.Equal("Y", Split(CStr(Db("SELECT data FROM configs WHERE name='East'")), "|")(5))
         AddSite("North", "N,N,N,N,N,N,N,N,N,N,N,N,N,N,N,N,N,N")
         Click(Forms.Main.QuestionsToolStripMenuItem)
+        ' A tick not saved is asked about on Back.
+        Click(Forms.Questions.List1)
+        Click(Forms.Questions.BackAddr)
+        Assert.Contains("Are you sure you want to exit without saving your changes?", Said)
         With Forms.Questions
             .List1.SetItemChecked(1, True)
             .List1.SetItemChecked(6, True)
@@ -74,6 +89,10 @@ Public Class ConfigTests
         Assert.True(Forms.Questions.RB2.Checked And Forms.Questions.RB4.Checked And Not Forms.Questions.RB3.Checked)
         Assert.True(Forms.Questions.RB7.Checked)
         Assert.Equal("500", Forms.Questions.Cnum.Text)
+        ' The next site loaded shows its own extra ticks.
+        AddSite("South", "N,N,N,N,N,N,Y,N,N,N,N,N,N,N,N,N,N,N")
+        Forms.Questions.qload()
+        Assert.False(Forms.Questions.CB10.Checked)
     End Sub
 
     <Fact>
@@ -97,6 +116,11 @@ Public Class ConfigTests
             Click(.SaveButton)
             Assert.Equal("Y", Db("SELECT sel FROM choice WHERE item='Beans'"))
             Assert.Equal("N", Db("SELECT sel FROM choice WHERE item='Milk'"))
+            ' Opened again, the screen lists each item once with its mark.
+            Click(.BackAddr)
+            Click(Forms.Main.ChoicePantryToolStripMenuItem)
+            Assert.Equal({"Beans", "Milk"}, .CLBox.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+            Assert.True(.CLBox.GetItemChecked(0))
             .DeleteBox.Text = "Milk"
             Click(.DeleteButton)
             Assert.Equal(0L, Db("SELECT count(*) FROM choice WHERE item='Milk'"))
@@ -112,6 +136,9 @@ Public Class ConfigTests
             .CLBox.SetItemChecked(0, True)
             Click(.SaveButton)
             Assert.Equal("Y", Db("SELECT sel FROM clothingchoice WHERE item='Coat'"))
+            Click(.BackAddr)
+            Click(Forms.Main.ClothingChoicePantryToolStripMenuItem)
+            Assert.Equal(1, .CLBox.Items.Count)
             .DeleteBox.Text = "Coat"
             Click(.DeleteButton)
             Assert.Equal(0L, Db("SELECT count(*) FROM clothingchoice"))
@@ -124,19 +151,19 @@ Public Class ConfigTests
         Dim other As String = Path.Combine(Path.GetTempPath(), "disco-sync-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(other)
         MakeDb(other)
-        Db("INSERT INTO db (date,time,client,stn,name) VALUES (20240301,'10:00:00','1','5','Local Ann')")
+        Db("INSERT INTO db (date,time,client,stn,name,addr) VALUES (20240301,'10:00:00','1','5','Local Ann','King''s Rd')")
         Dim mine As String = MyConnString
         MyConnString = "Data Source=" & Path.Combine(other, "DISCodb.s3db")
-        Db("INSERT INTO db (date,time,client,stn,name) VALUES (20240302,'11:00:00','2','6','Other Bob')")
+        Db("INSERT INTO db (date,time,client,stn,name,addr) VALUES (20240302,'11:00:00','2','6','Other Bob','O''Neil Ave')")
         MyConnString = mine
         Click(Forms.Main.SynchronizeDBToolStripMenuItem)
         Forms.Sync.SyncDb1.Text = other
         Answers.Enqueue(DialogResult.Yes)
         Click(Forms.Sync.Sync1)
         Assert.Contains("Merge complete.  A total of 1 records were added to the other database", Said)
-        Assert.Equal("Other Bob", Db("SELECT name FROM db WHERE client='2'"))
+        Assert.Equal("Other Bob/O'Neil Ave", Db("SELECT name||'/'||addr FROM db WHERE client='2'"))
         MyConnString = "Data Source=" & Path.Combine(other, "DISCodb.s3db")
-        Assert.Equal("Local Ann", Db("SELECT name FROM db WHERE client='1'"))
+        Assert.Equal("Local Ann/King's Rd", Db("SELECT name||'/'||addr FROM db WHERE client='1'"))
         Assert.Equal(2L, Db("SELECT count(*) FROM db"))
         MyConnString = mine
         Forms.Sync.SyncDb1.Text = Path.GetTempPath()

@@ -52,7 +52,15 @@ Public Class IntakeWalkTests
         Assert.True(Forms.Summary.Visible)
         Assert.Equal("1", Forms.Summary.ifm1.Text)
         Assert.Equal("2", Db("SELECT clientnum FROM clientnum WHERE id=1"))
-        Click(Forms.Summary.Submit1)
+        ' Regional settings with a 24-hour clock save the visit too.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Click(Forms.Summary.Submit1)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Matches("^\d\d:\d\d:\d\d$", CStr(Db("SELECT time FROM db")))
         Dim row As String = CStr(Db("SELECT client||'/'||homeless||'/'||name||'/'||housenum||'/'||addr||'/'||apt||'/'||city||'/'||zip||'/'||censustract||'/'||hhsize||'/'||age||'/'||sex||'/'||healthins||'/'||disabled||'/'||foodstamps||'/'||hisp||'/'||ethnicity||'/'||education||'/'||famty||'/'||incsrc||'/'||income||'/'||housing||'/'||wic||'/'||esgsubpop||'/'||fhh||'/'||date FROM db"))
         Assert.Equal("1/2/Ann Lee/12/MAIN ST/3/SPRINGFIELD/12345/101.01/2/18-59^2-17^/2^1^/1/4/1/1^^/2^^/3/2/1/Under $1000/2/1/Veteran/1/" & curdy, row)
         Assert.Equal(1, curq)

@@ -83,6 +83,7 @@ Public Class SlipsTests
 
     <Fact>
     Public Sub ClothingSlipCountsTheHouseholdAndSkipPrintingSaves()
+        EnsurePrinter()
         StartClients("C")
         persname = "Bo Diaz" : hhldq = 6
         Dim ages() As String = {"34", "30", "9", "12", "5", "1"}
@@ -98,6 +99,10 @@ Public Class SlipsTests
         Click(Forms.Clothing.Button2)
         Assert.Equal("|Adult Male: 1|Adult Female: 1|Boys: 1|Girls: 2|Infants: 1|", Db("SELECT items FROM db WHERE name='Bo Diaz' AND type='C'"))
         Assert.False(NewPdf(before, 2))
+        ' The next client's slip prints again.
+        Submit()
+        Click(Forms.Clothing.Button1)
+        Assert.True(NewPdf(before))
     End Sub
 
     <Fact>
@@ -115,9 +120,7 @@ Public Class SlipsTests
             .DD2.SelectedIndex = 1
             Assert.Equal("1", .CB2.Text)
             .CB2.Text = "3"
-            Dim before As Integer = Pdfs()
-            Click(.Button1)
-            Assert.True(NewPdf(before))
+            Click(.Button2)
         End With
         Assert.True(Forms.StartM.Visible)
         Dim first As Object = Db("SELECT id FROM db WHERE name='Cy Fox'")
@@ -131,5 +134,9 @@ Public Class SlipsTests
         Assert.True(Forms.ServicesPrint.Visible)
         Assert.Equal("01/02/2024", Forms.ServicesPrint.Date1.Text)
         Assert.Equal({"2 Bus Pass", "3 Rent Help", ""}, {Forms.ServicesPrint.PV1.Text, Forms.ServicesPrint.PV2.Text, Forms.ServicesPrint.PV3.Text})
+        ' After Skip Printing for the first visit, this one prints.
+        Dim before As Integer = Pdfs()
+        Click(Forms.ServicesPrint.Button1)
+        Assert.True(NewPdf(before))
     End Sub
 End Class
