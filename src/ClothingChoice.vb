@@ -73,7 +73,7 @@ Public Class ClothingChoice
         entrd = "Y"
     End Sub
 
-    Private Sub ChoiceList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub ClothingChoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
         ' 7 is the No answer. It is cleared once this close is over, so the next close asks again.
         If cf = 7 Then

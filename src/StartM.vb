@@ -34,7 +34,7 @@ Public Class StartM
     End Sub
 
     'Asks for confirmation before exiting
-    Private Sub sfb_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub StartM_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The question is only asked when cf is empty. EX_Click clears cf first, so Exit always
         ' asks. The other forms closing at the same time reuse the answer stored in cf.
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")

@@ -303,10 +303,7 @@ Public Class Summary
         curq = 6
         findnext()
     End Sub
-    ''' <summary>
-    ''' Despite its name, this handles WIC2.Click. Dis2 is handled by Dis2_Click_1.
-    ''' </summary>
-    Private Sub Dis2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WIC2.Click
+    Private Sub WIC2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WIC2.Click
         Me.Hide()
         curq = 15
         findnext()
@@ -341,7 +338,7 @@ Public Class Summary
         curq = 3
         findnext()
     End Sub
-    Private Sub Dis2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dis2.Click
+    Private Sub Dis2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dis2.Click
         Me.Hide()
         curq = 6
         findnext()

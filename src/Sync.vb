@@ -1,6 +1,6 @@
 Public Class Sync
     Dim MyConnection As New SQLite.SQLiteConnection(MyConnString)
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sync1.Click
+    Private Sub Sync1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sync1.Click
         Dim i As Integer
         Dim syncConn As SQLite.SQLiteConnection
         If SyncDb1.Text = "" Then 'no database declared
@@ -41,11 +41,11 @@ Public Class Sync
                         cmd2.Parameters.AddWithValue("@stn", "" & rdr.GetValue(5))
                         Dim id As Integer = cmd2.ExecuteScalar
                         If id = 0 Then 'record does not exist in local database
-                            Dim cPath As String = rdr.GetValue(7)
-                            cPath = cPath.Replace("'", "")
+                            Dim cName As String = rdr.GetValue(7)
+                            cName = cName.Replace("'", "")
                             cmd2 = New SQLite.SQLiteCommand("INSERT INTO db VALUES (NULL,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28,@p29,@p30,@p31,@p32,@p33,@p34,@p35,@p36,@p37,@p38,@p39,@p40,@p41);", MyConnection)
                             For j As Integer = 1 To 41
-                                cmd2.Parameters.AddWithValue("@p" & j, If(j = 7, cPath, "" & rdr.GetValue(j)))
+                                cmd2.Parameters.AddWithValue("@p" & j, If(j = 7, cName, "" & rdr.GetValue(j)))
                             Next
                             rows = cmd2.ExecuteNonQuery
                             i += 1
@@ -75,11 +75,11 @@ Public Class Sync
                         cmd2.Parameters.AddWithValue("@stn", "" & rdr.GetValue(5))
                         Dim id As Integer = cmd2.ExecuteScalar
                         If id = 0 Then 'record does not exist in other database
-                            Dim cPath As String = rdr.GetValue(7)
-                            cPath = cPath.Replace("'", "")
+                            Dim cName As String = rdr.GetValue(7)
+                            cName = cName.Replace("'", "")
                             cmd2 = New SQLite.SQLiteCommand("INSERT INTO db VALUES (NULL,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28,@p29,@p30,@p31,@p32,@p33,@p34,@p35,@p36,@p37,@p38,@p39,@p40,@p41);", syncConn)
                             For j As Integer = 1 To 41
-                                cmd2.Parameters.AddWithValue("@p" & j, If(j = 7, cPath, "" & rdr.GetValue(j)))
+                                cmd2.Parameters.AddWithValue("@p" & j, If(j = 7, cName, "" & rdr.GetValue(j)))
                             Next
                             rows = cmd2.ExecuteNonQuery
                             i += 1
