@@ -77,9 +77,9 @@ Public Class ChoiceList
     Private Sub ChoiceList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'Handle User attempt to Close Control (supress windows quit)
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", vbYesNo, "Exit?")
-        ' cf keeps the answer for the other forms closing at the same time. 7 is vbNo; it is
+        ' cf keeps the answer for the other forms closing at the same time. A No is
         ' cleared once this close is over, so the next close asks again.
-        If cf = 7 Then
+        If cf = vbNo Then
             e.Cancel = True
             BeginInvoke(New MethodInvoker(Sub() cf = ""))
         Else

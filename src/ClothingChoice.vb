@@ -75,8 +75,8 @@ Public Class ClothingChoice
 
     Private Sub ClothingChoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
-        ' 7 is the No answer. It is cleared once this close is over, so the next close asks again.
-        If cf = 7 Then
+        ' A No is cleared once this close is over, so the next close asks again.
+        If cf = vbNo Then
             e.Cancel = True
             BeginInvoke(New MethodInvoker(Sub() cf = ""))
         Else

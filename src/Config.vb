@@ -42,11 +42,11 @@ Public Class Config
     End Sub
 
     Private Sub Config_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        ' An empty cf means ask. A reply of 7 is No, which cancels the close; it is cleared once
+        ' An empty cf means ask. A reply of No cancels the close; it is cleared once
         ' this close is over, so the next close asks again. EX clears cf so the question is always
         ' asked from the button.
         If cf = "" Then cf = (MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?"))
-        If cf = 7 Then
+        If cf = vbNo Then
             e.Cancel = True
             BeginInvoke(New MethodInvoker(Sub() cf = ""))
         Else

@@ -5,7 +5,7 @@ Imports Microsoft.Office.Interop
 
 Public Class Main
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        cf = 6
+        cf = vbYes
         Application.Exit()
     End Sub
 
@@ -129,7 +129,7 @@ Public Class Main
         End Try
 
         If tf <> "Yes" Then
-            cf = 6
+            cf = vbYes
             System.Diagnostics.Process.Start(ourl)
             Application.Exit()
         End If

@@ -8,10 +8,10 @@ Public Class StartM
         'Ensures that pantry type has been chosen
         If pantrycfg = Nothing And Questions.RB1.Checked = False Then
             Dim x As Integer = MsgBox("No Pantry options are selected.  Do you want to select one?", MsgBoxStyle.YesNo)
-            ' 6 is the Yes result of MsgBox. pantrycfg becomes "N", so the next click on Yes no
+            ' On Yes, pantrycfg becomes "N", so the next click on Yes no
             ' longer prompts and goes straight on. Answering No leaves resp empty, and the client
             ' proceeds as homeless.
-            If x = 6 Then
+            If x = vbYes Then
                 resp = "Y"
                 pantrycfg = "N"
             End If
@@ -38,9 +38,9 @@ Public Class StartM
         ' The question is only asked when cf is empty. EX_Click clears cf first, so Exit always
         ' asks. The other forms closing at the same time reuse the answer stored in cf.
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
-        ' 7 is the No result of MsgBox. It is cleared once this close is over, so the next close
+        ' A No is cleared once this close is over, so the next close
         ' asks again.
-        If cf = 7 Then
+        If cf = vbNo Then
             e.Cancel = True
             BeginInvoke(New MethodInvoker(Sub() cf = ""))
         Else

@@ -64,10 +64,10 @@ Public Class Summary
         End If
     End Sub
     Private Sub Summary_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' cf is asked only when empty. MsgBox returns 7 for No, which cancels the close; it is
+        ' cf is asked only when empty. A No cancels the close; it is
         ' cleared once this close is over, so the next close asks again.
         If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
-        If cf = 7 Then
+        If cf = vbNo Then
             e.Cancel = True
             BeginInvoke(New MethodInvoker(Sub() cf = ""))
         Else
@@ -107,7 +107,7 @@ Public Class Summary
                 tot = MsgBox("Warning, this Client # already exists within the database. Change anyway?" & vbCrLf & "Click Yes to accept, or No to go back and change the Client #", MsgBoxStyle.YesNo)
                 ' Answering No sets user, which skips the save below and leaves this form open so
                 ' the number can be changed.
-                If tot = 7 Then user = "Y"
+                If tot = vbNo Then user = "Y"
             End If
             ifmnum = ifm1.Text
         End If
@@ -378,9 +378,9 @@ Public Class Summary
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim tot As Integer
         tot = MsgBox("Are you sure you want to cancel this client?", MsgBoxStyle.YesNo)
-        ' MsgBox returns 6 for Yes. curq 0 sends findnext back to the first question, and nothing
+        ' On Yes, curq 0 sends findnext back to the first question, and nothing
         ' is saved.
-        If tot = 6 Then
+        If tot = vbYes Then
             curq = 0
             findnext()
         End If

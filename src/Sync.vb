@@ -25,7 +25,7 @@ Public Class Sync
                 End If
                 PB1.Maximum = PBmax
                 Dim response As Integer = MsgBox("Your local database has " & rows2 & " records" & vbCrLf & "The Sync database has " & rows & " records" & vbCrLf & "Do you want to proceed to merge?", MsgBoxStyle.YesNo)
-                If response = 6 Then 'copy any records currently present in database to a newly created synchronized database
+                If response = vbYes Then 'copy any records currently present in database to a newly created synchronized database
                     syncConn.Open()
                     sqlQRY = "SELECT * FROM db WHERE 1;"
                     cmd = New SQLite.SQLiteCommand(sqlQRY, syncConn)
