@@ -9,8 +9,6 @@ Public Class ChoiceList
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'New Item Button - Checks Entries, add to Choice List
-        Dim t() As String
-
         If AddBox1.Text = Nothing Then
             MsgBox("You must enter a type of item in the Add Item Box")
 
@@ -26,8 +24,6 @@ Public Class ChoiceList
     End Sub
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         'Delete item from choicelist array and database record 
-        Dim del As Integer = 0
-
         ' Both lists are emptied and CLload lists every row again.
         CLBox.Items.Clear()
 
@@ -95,7 +91,7 @@ Public Class ChoiceList
         DeleteBox.Items.Clear()
         MyConnection.Open()
 
-        sqlQRY = ("SELECT id,item,sel FROM choice WHERE 1;")
+        sqlQRY = "SELECT id,item,sel FROM choice WHERE 1;"
         cmd = New SQLiteCommand(sqlQRY, MyConnection)
         ' ExecuteScalar gives the first row's id, and the list loads only when that id is above
         ' zero.
@@ -121,7 +117,7 @@ Public Class ChoiceList
 
         MyConnection.Open()
         'Load Hardcoded choice pantry into Box category selection control on this screen
-        sqlQRY = ("SELECT id,item FROM pantry WHERE id=" & 1 & ";")
+        sqlQRY = "SELECT id,item FROM pantry WHERE id=1;"
         cmd = New SQLiteCommand(sqlQRY, MyConnection)
         x = cmd.ExecuteScalar
         If x > 0 Then

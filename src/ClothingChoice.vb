@@ -21,21 +21,18 @@ Public Class ClothingChoice
         CLBox.Items.Add(AddBox1.Text)
         DeleteBox.Items.Add(AddBox1.Text)
 
-        Dim nitm As String = "INSERT INTO clothingchoice VALUES (NULL,'" & Replace(AddBox1.Text, "'", "''") & "','N','" & Replace(AddCatBox.Text, "'", "''") & "');"
-        rows = sqry(nitm)
+        rows = sqry("INSERT INTO clothingchoice VALUES (NULL,'" & Replace(AddBox1.Text, "'", "''") & "','N','" & Replace(AddCatBox.Text, "'", "''") & "');")
 
 
     End Sub
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
-        Dim i As Integer = 0 'counter variable
         ' Both lists are emptied and CLload lists every row again; the delete list only after its
         ' text is read.
         CLBox.Items.Clear()
         entrd = "Y"
 
-        Dim nitm As String = "DELETE FROM clothingchoice WHERE item='" & Replace(DeleteBox.Text, "'", "''") & "';"
-        rows = sqry(nitm)
+        rows = sqry("DELETE FROM clothingchoice WHERE item='" & Replace(DeleteBox.Text, "'", "''") & "';")
         DeleteBox.Items.Clear()
 
         CLload()

@@ -34,8 +34,8 @@ Public Class Config
         strDay = Split(curdt, "/")
         If Len(strDay(0)) = 1 Then strDay(0) = "0" & strDay(0)
         If Len(strDay(1)) = 1 Then strDay(1) = "0" & strDay(1)
-        curmo = (CInt(strDay(2) & strDay(0)))
-        curdy = (CInt(curmo & strDay(1)))
+        curmo = CInt(strDay(2) & strDay(0))
+        curdy = CInt(curmo & strDay(1))
         Hide()
         curq = 0
         findnext()
@@ -45,7 +45,7 @@ Public Class Config
         ' An empty cf means ask. A reply of No cancels the close; it is cleared once
         ' this close is over, so the next close asks again. EX clears cf so the question is always
         ' asked from the button.
-        If cf = "" Then cf = (MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?"))
+        If cf = "" Then cf = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Exit?")
         If cf = vbNo Then
             e.Cancel = True
             BeginInvoke(New MethodInvoker(Sub() cf = ""))
@@ -305,7 +305,7 @@ Public Class Config
         If tot > 0 Then
             rdr = cmd.ExecuteReader
             While rdr.Read
-                Done.ChooseBox.Items.Add((rdr.GetValue(0) & ") ") & rdr.GetValue(1) & "-" & rdr.GetValue(2) & "-" & rdr.GetValue(3))
+                Done.ChooseBox.Items.Add(rdr.GetValue(0) & ") " & rdr.GetValue(1) & "-" & rdr.GetValue(2) & "-" & rdr.GetValue(3))
             End While
         End If
         MyConnection.Close()

@@ -307,7 +307,7 @@ Public Module Module1
         End If
         Dim v(41) As String
         For i As Integer = 0 To 41
-            v(i) = "" & r.GetValue(i).ToString
+            v(i) = r.GetValue(i).ToString
         Next
         conn.Close()
         ifmnum = v(3)

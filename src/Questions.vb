@@ -17,7 +17,7 @@ Public Class Questions
     Private Sub saveconfig()
 
         Dim array(50) As String
-        Dim dataline, cfline As String
+        Dim cfline As String
         Dim x, y, z As Integer
 
         'LIST1

@@ -54,9 +54,9 @@ Public Class ServicesPrint
         ' When dup is "Yes" the save is skipped for this client only, and dup is cleared for the
         ' next one.
         If dup <> "Yes" Then
-            ' Quotes are doubled so a name or id holding an apostrophe stays inside the SQL string
+            ' Quotes are doubled so a service holding an apostrophe stays inside the SQL string
             ' literal.
-            rows = sqry("UPDATE db SET items='" & Replace(fd, "'", "''") & "' WHERE id='" & Replace(CStr(id), "'", "''") & "';")
+            rows = sqry("UPDATE db SET items='" & Replace(fd, "'", "''") & "' WHERE id='" & id & "';")
         Else
             dup = Nothing
         End If

@@ -1,7 +1,5 @@
 Public Class StartM
 
-    Dim line As String
-
     'Response to homeless question
     Private Sub yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yes.Click
         Dim resp As String = Nothing

@@ -9,8 +9,6 @@ Public Class Summary
     Dim MyConnection As New SQLiteConnection(MyConnString)
     Dim last As String
     Dim txch As String
-    Dim prev As Integer
-    Dim prevc As Integer
 
     Public Sub Language()
         ' Any value of lang other than "Eng" gets the Spanish text. CreateNotes keeps its English
@@ -122,7 +120,7 @@ Public Class Summary
             If tmp(1) = "PM" And Val(hrs(0)) < 12 Then hrs(0) = Val(hrs(0)) + 12
             If tmp(1) = "AM" And Val(hrs(0)) = 12 Then hrs(0) = "00"
             If Len(hrs(0)) = 1 Then hrs(0) = "0" & hrs(0)
-            tm = CStr(hrs(0)) & ":" & hrs(1) & ":" & hrs(2)
+            tm = hrs(0) & ":" & hrs(1) & ":" & hrs(2)
             ' Builds per-person lists with a trailing "^". For example, ages 34 and 8 give
             ' "34^8^". When hhldq is 0, the client's own answers still make one entry.
             For i = 0 To Math.Max(hhldq, 1) - 1
