@@ -1,6 +1,6 @@
 Imports STRGS = Microsoft.VisualBasic.Strings
 Imports System.IO
-Imports System.TextWriter
+Imports System.IO.TextWriter
 Imports System.Text.ASCIIEncoding
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
