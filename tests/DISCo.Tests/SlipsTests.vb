@@ -1,7 +1,7 @@
 Imports System.IO
 Imports DISCo.Module1
 
-''' <summary>Issue jobs: the food, clothing and services slips at the end of an intake.</summary>
+''' <summary>The food, clothing and services slips at the end of an intake.</summary>
 Public Class SlipsTests
     Private ReadOnly pdfdir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
 

@@ -4,7 +4,7 @@ Imports DISCo.Module1
 ''' The intake pages of steps 11-18 and 36 (Education, FamType, Inc, Inclvl, Housing, Done),
 ''' the client search and the client notes, used the way a volunteer does after Config's Start.
 ''' </summary>
-Public Class WalkPagesBTests
+Public Class EducationToDonePagesTests
     ' Config's Start (curq 0) shows StartM; No (not homeless) goes on to the first collected step.
     Private Sub Begin(ParamArray ByVal steps() As Integer)
         For Each s In steps

@@ -4,7 +4,7 @@ Imports DISCo.Module1
 ''' The intake pages of steps 2-6 and 10: NameScr, Addr, Ppl, Hisp and Eth, walked the way a
 ''' volunteer does after Config's Start.
 ''' </summary>
-Public Class WalkPagesATests
+Public Class NameToRacePagesTests
     ' A county street list, then Config's Start (curq 0): StartM shows the first client. The
     ' test sets the collected steps in qlist before.
     Private Sub Begin()
