@@ -378,7 +378,7 @@ Public Class Config
         Dim impfi As String = "dbtable.sql"
         Dim ctr As Integer = 0
         Dim ctr10 As Integer = 0
-        Dim sqry As String = ""
+        Dim batch As String = ""
 
         If My.Computer.FileSystem.FileExists(impfi) Then
             Dim SR2 As New System.IO.StreamReader(impfi)
@@ -388,21 +388,21 @@ Public Class Config
                 ' The first line opens a transaction. Lines are joined with no separator, so each
                 ' must end in a semicolon.
                 If ctr10 = 0 Then
-                    sqry = "BEGIN TRANSACTION;" & curLine
+                    batch = "BEGIN TRANSACTION;" & curLine
                     ctr10 = 1
                 ElseIf ctr10 = 10 Then
-                    sqry = sqry & curLine & "COMMIT"
-                    rows = Module1.sqry(sqry)
+                    batch = batch & curLine & "COMMIT"
+                    rows = Module1.sqry(batch)
                     ctr10 = 0
-                    sqry = ""
+                    batch = ""
                 Else
-                    sqry = sqry & curLine
+                    batch = batch & curLine
                     ctr10 = ctr10 + 1
                 End If
                 ctr = ctr + 1
             Loop
             ' Commits any lines left over after the last full batch.
-            If Not sqry = "" Then rows = Module1.sqry(sqry & "COMMIT")
+            If Not batch = "" Then rows = Module1.sqry(batch & "COMMIT")
             SR2.Close()
             ' ctr counts lines read from the file.
             MsgBox(ctr & "records imported successfully into data table")

@@ -89,7 +89,7 @@ Public Class Summary
         Dim user As String = Nothing
         Dim i As Integer
         Dim tmp() As String
-        Dim tot As Integer
+        Dim answer As Integer
         Dim hrs() As String
 
         ' txch is set only by ifm1_TextChanged, so the duplicate-number check runs only after the
@@ -102,10 +102,10 @@ Public Class Summary
             id = cmd.ExecuteScalar()
             MyConnection.Close()
             If id > 0 Then
-                tot = MsgBox("Warning, this Client # already exists within the database. Change anyway?" & vbCrLf & "Click Yes to accept, or No to go back and change the Client #", MsgBoxStyle.YesNo)
+                answer = MsgBox("Warning, this Client # already exists within the database. Change anyway?" & vbCrLf & "Click Yes to accept, or No to go back and change the Client #", MsgBoxStyle.YesNo)
                 ' Answering No sets user, which skips the save below and leaves this form open so
                 ' the number can be changed.
-                If tot = vbNo Then user = "Y"
+                If answer = vbNo Then user = "Y"
             End If
             ifmnum = ifm1.Text
         End If
@@ -374,11 +374,11 @@ Public Class Summary
         txch = "Y"
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim tot As Integer
-        tot = MsgBox("Are you sure you want to cancel this client?", MsgBoxStyle.YesNo)
+        Dim answer As Integer
+        answer = MsgBox("Are you sure you want to cancel this client?", MsgBoxStyle.YesNo)
         ' On Yes, curq 0 sends findnext back to the first question, and nothing
         ' is saved.
-        If tot = vbYes Then
+        If answer = vbYes Then
             curq = 0
             findnext()
         End If
