@@ -52,9 +52,9 @@ Public Class Addr
             rdr = cmd.ExecuteReader
             If rdr.Read() Then
                 fnd = True
-                CityBox.Text = "" & rdr.GetValue(0).ToString
-                fzip = "" & rdr.GetValue(1).ToString
-                fcensus = "" & rdr.GetValue(2).ToString
+                CityBox.Text = rdr.GetValue(0).ToString
+                fzip = rdr.GetValue(1).ToString
+                fcensus = rdr.GetValue(2).ToString
             End If
             MyConnection.Close()
         End If
@@ -72,7 +72,7 @@ Public Class Addr
         cmd = New SQLiteCommand(sqlQRY, MyConnection)
         rdr = cmd.ExecuteReader
         While rdr.Read
-            street.Items.Add("" & rdr.GetValue(0).ToString)
+            street.Items.Add(rdr.GetValue(0).ToString)
         End While
         MyConnection.Close()
         HouseBox.Text = housenum

@@ -24,8 +24,8 @@ Public Class ReportsSH
         cmd = New SQLiteCommand(sqlQRY, MyConnection)
         rdr = cmd.ExecuteReader
         If rdr.Read() Then
-            lines.Add("" & rdr.GetValue(0).ToString)
-            lines.Add("" & rdr.GetValue(1).ToString)
+            lines.Add(rdr.GetValue(0).ToString)
+            lines.Add(rdr.GetValue(1).ToString)
             lines.Add(rdr.GetValue(2).ToString & ", " & rdr.GetValue(3).ToString & " " & rdr.GetValue(4).ToString)
             lines.Add("")
         End If

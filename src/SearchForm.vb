@@ -19,7 +19,7 @@ Public Class SearchForm
         cmd.Parameters.AddWithValue("@name", "%" & Trim(Name1.Text) & "%")
         rdr = cmd.ExecuteReader
         While rdr.Read
-            clients.Add("" & rdr.GetValue(0).ToString)
+            clients.Add(rdr.GetValue(0).ToString)
             ResultList.Items.Add(rdr.GetValue(0) & ")  " & rdr.GetValue(1) & "  -  " & Trim(rdr.GetValue(2) & " " & rdr.GetValue(3) & " " & rdr.GetValue(4)) & ", " & rdr.GetValue(5))
         End While
         MyConnection.Close()
